@@ -1,0 +1,87 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class PendingRpt
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PendingRpt))
+        Me.CrystalReportViewer1 = New CrystalDecisions.Windows.Forms.CrystalReportViewer()
+        Me.comboprinttype = New System.Windows.Forms.ComboBox()
+        Me.btnfindbill = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'CrystalReportViewer1
+        '
+        Me.CrystalReportViewer1.ActiveViewIndex = -1
+        Me.CrystalReportViewer1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CrystalReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CrystalReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.CrystalReportViewer1.Name = "CrystalReportViewer1"
+        Me.CrystalReportViewer1.SelectionFormula = ""
+        Me.CrystalReportViewer1.Size = New System.Drawing.Size(374, 266)
+        Me.CrystalReportViewer1.TabIndex = 0
+        Me.CrystalReportViewer1.ViewTimeSelectionFormula = ""
+        '
+        'comboprinttype
+        '
+        Me.comboprinttype.DropDownHeight = 150
+        Me.comboprinttype.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.comboprinttype.DropDownWidth = 300
+        Me.comboprinttype.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.comboprinttype.FormattingEnabled = True
+        Me.comboprinttype.IntegralHeight = False
+        Me.comboprinttype.Location = New System.Drawing.Point(4, 36)
+        Me.comboprinttype.MaxDropDownItems = 5
+        Me.comboprinttype.Name = "comboprinttype"
+        Me.comboprinttype.Size = New System.Drawing.Size(137, 24)
+        Me.comboprinttype.TabIndex = 251
+        '
+        'btnfindbill
+        '
+        Me.btnfindbill.BackColor = System.Drawing.Color.Black
+        Me.btnfindbill.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnfindbill.ForeColor = System.Drawing.Color.White
+        Me.btnfindbill.Location = New System.Drawing.Point(4, 66)
+        Me.btnfindbill.Name = "btnfindbill"
+        Me.btnfindbill.Size = New System.Drawing.Size(137, 32)
+        Me.btnfindbill.TabIndex = 252
+        Me.btnfindbill.Text = "Search Bill"
+        Me.btnfindbill.UseVisualStyleBackColor = False
+        '
+        'PendingRpt
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(374, 266)
+        Me.Controls.Add(Me.btnfindbill)
+        Me.Controls.Add(Me.comboprinttype)
+        Me.Controls.Add(Me.CrystalReportViewer1)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "PendingRpt"
+        Me.Text = "PendingRpt"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents CrystalReportViewer1 As CrystalDecisions.Windows.Forms.CrystalReportViewer
+    Friend WithEvents comboprinttype As System.Windows.Forms.ComboBox
+    Private WithEvents btnfindbill As System.Windows.Forms.Button
+End Class
