@@ -43,6 +43,12 @@ Partial Public Class Class2
         ' MUST BE OVERRIDDEN
     End Sub
 
+    Private Sub ShapedForm_MouseDown(ByVal sender As Object, ByVal E As System.Windows.Forms.MouseEventArgs)
+        ' Starts the drag that ShapedForm_MouseMove follows and ShapedForm_MouseUp ends.
+        Me.bFormDragging = True
+        Me.oPointClicked = New Point(E.X, E.Y)
+    End Sub
+
     Private Sub ShapedForm_MouseUp(ByVal sender As Object, ByVal E As System.Windows.Forms.MouseEventArgs) _
        Handles MyBase.MouseUp
         Me.bFormDragging = False

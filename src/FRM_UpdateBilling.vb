@@ -726,7 +726,7 @@ Public Class FRM_UpdateBilling
     Private Sub txtfinalamount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtfinalamount.TextChanged
         Try
             calculatefinalamt()
-            lblamtinword.Text = AmtInWord((CType(txtfinalamount.Text.Trim, Decimal)))
+            lblamtinword.Text = AmountInWord((CType(txtfinalamount.Text.Trim, Decimal)))
         Catch ex As Exception
 
         End Try

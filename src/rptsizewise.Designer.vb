@@ -1,0 +1,82 @@
+Imports System
+Imports System.ComponentModel
+Imports System.Windows.Forms
+Imports CrystalDecisions.CrystalReports
+Imports CrystalDecisions.ReportSource
+Imports CrystalDecisions.Shared
+Imports CrystalDecisions.CrystalReports.Engine
+
+Public Class rptsizewise
+  Inherits ReportClass
+
+  Public Sub New()
+    MyBase.New
+  End Sub
+
+  Public Overrides Property ResourceName() As String
+    Get
+      Return "rptsizewise.rpt"
+    End Get
+    Set(ByVal value As String)
+      ' Do nothing
+    End Set
+  End Property
+
+  Public Overrides Property NewGenerator() As Boolean
+    Get
+      Return true
+    End Get
+    Set(ByVal value As Boolean)
+      ' Do nothing
+    End Set
+  End Property
+
+  Public Overrides Property FullResourceName() As String
+    Get
+      Return "FlaxBilling.rptsizewise.rpt"
+    End Get
+    Set(ByVal value As String)
+      ' Do nothing
+    End Set
+  End Property
+
+  <Browsable(false),  _
+   DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Hidden)>  _
+  Public ReadOnly Property Section1() As CrystalDecisions.CrystalReports.Engine.Section
+    Get
+      Return Me.ReportDefinition.Sections(0)
+    End Get
+  End Property
+
+  <Browsable(false),  _
+   DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Hidden)>  _
+  Public ReadOnly Property Section2() As CrystalDecisions.CrystalReports.Engine.Section
+    Get
+      Return Me.ReportDefinition.Sections(1)
+    End Get
+  End Property
+
+  <Browsable(false),  _
+   DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Hidden)>  _
+  Public ReadOnly Property Section3() As CrystalDecisions.CrystalReports.Engine.Section
+    Get
+      Return Me.ReportDefinition.Sections(2)
+    End Get
+  End Property
+
+  <Browsable(false),  _
+   DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Hidden)>  _
+  Public ReadOnly Property Section4() As CrystalDecisions.CrystalReports.Engine.Section
+    Get
+      Return Me.ReportDefinition.Sections(3)
+    End Get
+  End Property
+
+  <Browsable(false),  _
+   DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Hidden)>  _
+  Public ReadOnly Property Section5() As CrystalDecisions.CrystalReports.Engine.Section
+    Get
+      Return Me.ReportDefinition.Sections(4)
+    End Get
+  End Property
+End Class
