@@ -601,6 +601,130 @@ Partial Public Class DataSet1
                 Return CType(Me.Rows(index),ALLDATARow)
             End Get
         End Property
+        
+        Private Sub ALLDATADataTable_ALLDATARowChanging(ByVal sender As Object, ByVal e As ALLDATARowChangeEvent) Handles Me.ALLDATARowChanging
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class SHOP_DETAILSDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnSHOP_NAME As Global.System.Data.DataColumn
+        
+        Private columnSHOP_ADDRESS As Global.System.Data.DataColumn
+        
+        Private columnSHOP_CONTACT1 As Global.System.Data.DataColumn
+        
+        Private columnSHOP_CONTACT2 As Global.System.Data.DataColumn
+        
+        Private columnSHOP_GSTNO As Global.System.Data.DataColumn
+        
+        Private columnSHOP_EMAILID As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "SHOP_DETAILS"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SHOP_NAMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSHOP_NAME
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SHOP_ADDRESSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSHOP_ADDRESS
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SHOP_CONTACT1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSHOP_CONTACT1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SHOP_CONTACT2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSHOP_CONTACT2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SHOP_GSTNOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSHOP_GSTNO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SHOP_EMAILIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSHOP_EMAILID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnSHOP_NAME = MyBase.Columns("SHOP_NAME")
+            Me.columnSHOP_ADDRESS = MyBase.Columns("SHOP_ADDRESS")
+            Me.columnSHOP_CONTACT1 = MyBase.Columns("SHOP_CONTACT1")
+            Me.columnSHOP_CONTACT2 = MyBase.Columns("SHOP_CONTACT2")
+            Me.columnSHOP_GSTNO = MyBase.Columns("SHOP_GSTNO")
+            Me.columnSHOP_EMAILID = MyBase.Columns("SHOP_EMAILID")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnSHOP_NAME = New Global.System.Data.DataColumn("SHOP_NAME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSHOP_NAME)
+            Me.columnSHOP_ADDRESS = New Global.System.Data.DataColumn("SHOP_ADDRESS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSHOP_ADDRESS)
+            Me.columnSHOP_CONTACT1 = New Global.System.Data.DataColumn("SHOP_CONTACT1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSHOP_CONTACT1)
+            Me.columnSHOP_CONTACT2 = New Global.System.Data.DataColumn("SHOP_CONTACT2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSHOP_CONTACT2)
+            Me.columnSHOP_GSTNO = New Global.System.Data.DataColumn("SHOP_GSTNO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSHOP_GSTNO)
+            Me.columnSHOP_EMAILID = New Global.System.Data.DataColumn("SHOP_EMAILID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSHOP_EMAILID)
+        End Sub
     End Class
     
 End Class

@@ -8,6 +8,247 @@ Partial Public Class DataSet1
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
+        Private columnBILL_DATE As Global.System.Data.DataColumn
+        
+        Private columnTOTAL_SQFT As Global.System.Data.DataColumn
+        
+        Private columnRATE As Global.System.Data.DataColumn
+        
+        Private columnADVANCE As Global.System.Data.DataColumn
+        
+        Private columnFINAL_AMOUNT As Global.System.Data.DataColumn
+        
+        Private columnAMTINWORD As Global.System.Data.DataColumn
+        
+        Private columnARCHITECT_NAME As Global.System.Data.DataColumn
+        
+        Private columnARCHITECT_ADDRESS As Global.System.Data.DataColumn
+        
+        Private columnARCHITECT_CONTACT As Global.System.Data.DataColumn
+        
+        Private columnARCHITECT_EMAILID As Global.System.Data.DataColumn
+        
+        Private columnCLIENT_NAME As Global.System.Data.DataColumn
+        
+        Private columnNAME_OF_PROJECT As Global.System.Data.DataColumn
+        
+        Private columnSUBJECT As Global.System.Data.DataColumn
+        
+        Private columnFLOOR_NAME As Global.System.Data.DataColumn
+        
+        Private columnBILL_NO As Global.System.Data.DataColumn
+        
+        Private columnINVOICE_NO As Global.System.Data.DataColumn
+        
+        Private columnFLOOR_ID As Global.System.Data.DataColumn
+        
+        Private columnWORKINSQFT As Global.System.Data.DataColumn
+        
+        Private columnPAY_DATE As Global.System.Data.DataColumn
+        
+        Private columnDEBIT As Global.System.Data.DataColumn
+        
+        Private columnCREDIT As Global.System.Data.DataColumn
+        
+        Private columnPAY_DESC As Global.System.Data.DataColumn
+        
+        Private columnCONTACT_NO As Global.System.Data.DataColumn
+        
+        Private columnEMAIL_ID As Global.System.Data.DataColumn
+        
+        Private columnCGSTNUM As Global.System.Data.DataColumn
+        
+        Private columnCGSTAMOUNT As Global.System.Data.DataColumn
+        
+        Private columnSGSTNUM As Global.System.Data.DataColumn
+        
+        Private columnSGSTAMOUNT As Global.System.Data.DataColumn
+        
+        Private columnSHOP_NAME As Global.System.Data.DataColumn
+        
+        Private columnSHOP_ADDRESS As Global.System.Data.DataColumn
+        
+        Private columnSHOP_CONTACT1 As Global.System.Data.DataColumn
+        
+        Private columnSHOP_CONTACT2 As Global.System.Data.DataColumn
+        
+        Private columnSHOP_GSTNO As Global.System.Data.DataColumn
+        
+        Private columnSHOP_EMAILID As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "BILLPRINT"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BILL_DATEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBILL_DATE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TOTAL_SQFTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTOTAL_SQFT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RATEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRATE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ADVANCEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnADVANCE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FINAL_AMOUNTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFINAL_AMOUNT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AMTINWORDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAMTINWORD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ARCHITECT_NAMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnARCHITECT_NAME
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ARCHITECT_ADDRESSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnARCHITECT_ADDRESS
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ARCHITECT_CONTACTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnARCHITECT_CONTACT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ARCHITECT_EMAILIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnARCHITECT_EMAILID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CLIENT_NAMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCLIENT_NAME
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NAME_OF_PROJECTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNAME_OF_PROJECT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SUBJECTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSUBJECT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FLOOR_NAMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFLOOR_NAME
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BILL_NOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBILL_NO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property INVOICE_NOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnINVOICE_NO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FLOOR_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFLOOR_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property WORKINSQFTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWORKINSQFT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PAY_DATEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPAY_DATE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DEBITColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDEBIT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CREDITColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCREDIT
+            End Get
+        End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property PAY_DESCColumn() As Global.System.Data.DataColumn
             Get
@@ -406,10 +647,10 @@ Partial Public Class DataSet1
             Return type
         End Function
         
-        Private Sub BILLPRINTDataTable_BILLPRINTRowChanging(ByVal sender As Object, ByVal e As BILLPRINTRowChangeEvent)
+        Private Sub BILLPRINTDataTable_BILLPRINTRowChanging(ByVal sender As Object, ByVal e As BILLPRINTRowChangeEvent) Handles Me.BILLPRINTRowChanging
         End Sub
         
-        Private Sub BILLPRINTDataTable_ColumnChanging(ByVal sender As Object, ByVal e As Global.System.Data.DataColumnChangeEventArgs)
+        Private Sub BILLPRINTDataTable_ColumnChanging(ByVal sender As Object, ByVal e As Global.System.Data.DataColumnChangeEventArgs) Handles Me.ColumnChanging
             If (e.Column.ColumnName = Me.BILL_NOColumn.ColumnName) Then
             End If
         End Sub
@@ -521,6 +762,202 @@ Partial Public Class DataSet1
         
         Public Event BILL_DETAILSRowChanged As BILL_DETAILSRowChangeEventHandler
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnFLOOR_ID = MyBase.Columns("FLOOR_ID")
+            Me.columnWORKINSQFT = MyBase.Columns("WORKINSQFT")
+            Me.columnFLOOR_NAME = MyBase.Columns("FLOOR_NAME")
+            Me.columnRATE = MyBase.Columns("RATE")
+            Me.columnBILL_NO = MyBase.Columns("BILL_NO")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnFLOOR_ID = New Global.System.Data.DataColumn("FLOOR_ID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFLOOR_ID)
+            Me.columnWORKINSQFT = New Global.System.Data.DataColumn("WORKINSQFT", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWORKINSQFT)
+            Me.columnFLOOR_NAME = New Global.System.Data.DataColumn("FLOOR_NAME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFLOOR_NAME)
+            Me.columnRATE = New Global.System.Data.DataColumn("RATE", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRATE)
+            Me.columnBILL_NO = New Global.System.Data.DataColumn("BILL_NO", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBILL_NO)
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class RECEIPTDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnBILL_NO As Global.System.Data.DataColumn
+        
+        Private columnPAY_DATE As Global.System.Data.DataColumn
+        
+        Private columnDEBIT As Global.System.Data.DataColumn
+        
+        Private columnCREDIT As Global.System.Data.DataColumn
+        
+        Private columnPAY_ID As Global.System.Data.DataColumn
+        
+        Private columnNAME_OF_PROJECT As Global.System.Data.DataColumn
+        
+        Private columnSUBJECT As Global.System.Data.DataColumn
+        
+        Private columnARCHITECT_NAME As Global.System.Data.DataColumn
+        
+        Private columnARCHITECT_ADDRESS As Global.System.Data.DataColumn
+        
+        Private columnAMTINWORD As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "RECEIPT"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BILL_NOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBILL_NO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PAY_DATEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPAY_DATE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DEBITColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDEBIT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CREDITColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCREDIT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PAY_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPAY_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NAME_OF_PROJECTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNAME_OF_PROJECT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SUBJECTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSUBJECT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ARCHITECT_NAMEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnARCHITECT_NAME
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ARCHITECT_ADDRESSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnARCHITECT_ADDRESS
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property AMTINWORDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAMTINWORD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnBILL_NO = MyBase.Columns("BILL_NO")
+            Me.columnPAY_DATE = MyBase.Columns("PAY_DATE")
+            Me.columnDEBIT = MyBase.Columns("DEBIT")
+            Me.columnCREDIT = MyBase.Columns("CREDIT")
+            Me.columnPAY_ID = MyBase.Columns("PAY_ID")
+            Me.columnNAME_OF_PROJECT = MyBase.Columns("NAME_OF_PROJECT")
+            Me.columnSUBJECT = MyBase.Columns("SUBJECT")
+            Me.columnARCHITECT_NAME = MyBase.Columns("ARCHITECT_NAME")
+            Me.columnARCHITECT_ADDRESS = MyBase.Columns("ARCHITECT_ADDRESS")
+            Me.columnAMTINWORD = MyBase.Columns("AMTINWORD")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnBILL_NO = New Global.System.Data.DataColumn("BILL_NO", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBILL_NO)
+            Me.columnPAY_DATE = New Global.System.Data.DataColumn("PAY_DATE", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPAY_DATE)
+            Me.columnDEBIT = New Global.System.Data.DataColumn("DEBIT", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDEBIT)
+            Me.columnCREDIT = New Global.System.Data.DataColumn("CREDIT", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCREDIT)
+            Me.columnPAY_ID = New Global.System.Data.DataColumn("PAY_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPAY_ID)
+            Me.columnNAME_OF_PROJECT = New Global.System.Data.DataColumn("NAME_OF_PROJECT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNAME_OF_PROJECT)
+            Me.columnSUBJECT = New Global.System.Data.DataColumn("SUBJECT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSUBJECT)
+            Me.columnARCHITECT_NAME = New Global.System.Data.DataColumn("ARCHITECT_NAME", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnARCHITECT_NAME)
+            Me.columnARCHITECT_ADDRESS = New Global.System.Data.DataColumn("ARCHITECT_ADDRESS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnARCHITECT_ADDRESS)
+            Me.columnAMTINWORD = New Global.System.Data.DataColumn("AMTINWORD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAMTINWORD)
+        End Sub
     End Class
     
 End Class

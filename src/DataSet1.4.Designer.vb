@@ -10,6 +10,12 @@ Partial Public Class DataSet1
         Private tableBILL_HEADER As BILL_HEADERDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableBILL_HEADER = CType(Me.Table,BILL_HEADERDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property ID() As String
             Get
                 Try 
