@@ -35,4 +35,23 @@ Public Module Helpers
         End Try
         Return texts
     End Function
+    ''' <summary>
+    ''' Writes a consultant, a client of theirs, a floor and one bill of a single floor line, with the
+    ''' SQL that FRM_GenerateInvoice sends; taxes are percentages. Returns the consultant's id.
+    ''' </summary>
+    Public Function MakeBill(ByVal billNo As Integer, ByVal billDate As Date, ByVal sqft As Decimal, ByVal rate As Decimal, ByVal advance As Decimal, Optional ByVal cgst As Decimal = 0, Optional ByVal sgst As Decimal = 0, Optional ByVal consultant As String = "Consultant") As Integer
+        Dim con As New DBConectivity
+        Dim id As Integer = billNo
+        con.executequery("INSERT INTO TBL_ARCHITECT_MASTER(ARCHITECT_ID,ARCHITECT_NAME,ARCHITECT_ADDRESS,ARCHITECT_CONTACT,ARCHITECT_EMAILID,ISVALID) VALUES (" & id & ",'" & consultant & "','Road " & id & "','555','c@example.org','Y')")
+        con.executequery("INSERT INTO TBL_CLIENT_MASTER(CLIENT_ID,ARCHITECT_ID,CLIENT_NAME,NAME_OF_PROJECT,SUBJECT,CONTACT_NO,EMAIL_ID,ISVALID,BILLYN) VALUES (" & id & "," & id & ",'Client " & id & "','Project " & id & "','Street " & id & "','556','k@example.org','Y','N')")
+        con.executequery("INSERT INTO TBL_FLOOR_MASTER(FLOOR_ID,FLOOR_NAME,ISVALID) VALUES (" & id + 100 & ",'Floor " & id & "','Y')")
+        Dim amount As Decimal = sqft * rate
+        Dim cgstAmount As Decimal = amount * cgst / 100, sgstAmount As Decimal = amount * sgst / 100
+        Dim final As Decimal = amount + cgstAmount + sgstAmount
+        Dim inv = Globalization.CultureInfo.InvariantCulture
+        con.executequery("INSERT INTO TBL_BILL_DETAIL(BILL_NO,FLOOR_ID,WORKINSQFT,ISVALID) VALUES (" & billNo & "," & id + 100 & "," & sqft.ToString(inv) & ",'Y')")
+        con.executequery("INSERT INTO TBL_BILL_HEADER(BILL_NO,ARCHITECT_ID,CLIENT_ID,BILL_DATE,TOTAL_SQFT,RATE,ADVANCE,FINAL_AMOUNT,AMTINWORD,TRANSACTION_DATE,ISVALID,CGSTNUM,CGSTAMOUNT,SGSTNUM,SGSTAMOUNT,OFFICEID) VALUES (" & billNo & "," & id & "," & id & ",'" & billDate.ToString("dd-MM-yyyy") & "'," & sqft.ToString(inv) & "," & rate.ToString(inv) & "," & advance.ToString(inv) & "," & final.ToString(inv) & ",'" & AmountInWord(final) & "','" & Date.Now.ToString("dd-MM-yyyy") & "','Y'," & cgst.ToString(inv) & "," & cgstAmount.ToString(inv) & "," & sgst.ToString(inv) & "," & sgstAmount.ToString(inv) & ",1)")
+        con.executequery("INSERT INTO TBL_PAY_DETAIL (BILL_NO,ARCHITECT_ID,CLIENT_ID,PAY_DATE,DEBIT,CREDIT,TRANS_DATE,PAY_DESC,ISVALID) VALUES(" & billNo & "," & id & "," & id & ",'" & billDate.ToString("dd-MM-yyyy") & "'," & advance.ToString(inv) & "," & (final - advance).ToString(inv) & ",'" & Date.Now.ToString("dd-MM-yyyy") & "','Advance Deposit','Y')")
+        Return id
+    End Function
 End Module
