@@ -2,7 +2,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Imports System.Data.OleDb
 ''' <summary>
 ''' Opens a saved bill by the number typed in, choosing the plain or VAT layout from the header's
-''' Vat value.
+''' CGST and SGST amounts.
 ''' </summary>
 Public Class BilllPrint
     Dim constr As New OleDbConnection
@@ -52,9 +52,9 @@ Public Class BilllPrint
             Dim VatDet As String
             ' Tables(0) is BILL_HEADER because it is filled first; a bill number with no header
             ' row makes Rows(0) throw.
-            VatDet = ds.Tables(0).Rows(0).Item("Vat").ToString()
-            ' Only "-" selects the plain layout; any other Vat value, including empty, uses the
-            ' VAT layout.
+            VatDet = If(ds.Tables(0).Rows(0).Item("CGSTAMOUNT") > 0 Or ds.Tables(0).Rows(0).Item("SGSTAMOUNT") > 0, "GST", "-")
+            ' A bill with tax (CGST or SGST amount above zero) takes the VAT layout; one without
+            ' tax ("-") takes the plain layout.
             If VatDet = "-" Then
                 rptdoc = New small
                 rptdoc.SetDataSource(ds)

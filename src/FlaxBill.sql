@@ -69,8 +69,7 @@ CREATE TABLE TBL_FLOOR_MASTER (
     ISVALID TEXT
 );
 
--- One row a bill. ADVANCE is what has been received so far. OFFICEID is a SHOP_ID. VAT is read
--- by BilllPrint (re-print) to choose its layout; nothing writes it.
+-- One row a bill. ADVANCE is what has been received so far. OFFICEID is a SHOP_ID.
 CREATE TABLE TBL_BILL_HEADER (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     BILL_NO INTEGER,
@@ -88,7 +87,6 @@ CREATE TABLE TBL_BILL_HEADER (
     SGSTNUM NUMERIC,
     SGSTAMOUNT NUMERIC,
     OFFICEID INTEGER,
-    VAT TEXT,
     ISVALID TEXT
 );
 

@@ -223,7 +223,7 @@ Public Class home
 
     Private Sub ToolStripMenuItem12_Click(sender As System.Object, e As System.EventArgs) Handles Print_Bill.Click
         Try
-            FRM_PrintBill.Show()
+            BilllPrint.Show()
         Catch ex As Exception
         End Try
     End Sub
@@ -237,7 +237,7 @@ Public Class home
 
     Private Sub ToolStripMenuItem7_Click(sender As System.Object, e As System.EventArgs) Handles Daily_Report.Click
         Try
-            FRM_DailyReport.Show()
+            DailyReport.Show()
         Catch ex As Exception
         End Try
     End Sub
@@ -383,7 +383,7 @@ Public Class home
 
     Private Sub SearchBillToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SearchBillToolStripMenuItem.Click
         Try
-            FRM_DailyReport.Show()
+            DailyReport.Show()
         Catch ex As Exception
         End Try
     End Sub
