@@ -264,7 +264,7 @@ Public Class FRM_UpdateInvoice
 
             DataGridView1.ColumnCount = 6
             DataGridView1.Columns(0).Name = "NO"
-            DataGridView1.Columns(1).Name = "FLOOR"
+            DataGridView1.Columns(1).Name = "FLOOR_NAME"
             DataGridView1.Columns(2).Name = "WORKINSQFT"
             DataGridView1.Columns(3).Name = "FLOOR_ID"
             DataGridView1.Columns(4).Name = "FLAG"
@@ -499,7 +499,7 @@ Public Class FRM_UpdateInvoice
     End Sub
     ''' <summary>
     ''' Each save inserts a new payment row for the bill, and earlier rows are left as they are.
-    ''' DEBIT takes the rate and CREDIT the balance. PAY_DATE is the bill date and TRANS_DATE is
+    ''' DEBIT takes the advance and CREDIT the balance. PAY_DATE is the bill date and TRANS_DATE is
     ''' today, both as dd-MM-yyyy text.
     ''' </summary>
     Private Sub insertinotpaydetail()
@@ -516,7 +516,7 @@ Public Class FRM_UpdateInvoice
                architectid.ToString + "," +
                clientid.ToString + "," +
                "'" + DateTimePicker1.Value.ToString("dd-MM-yyyy") + "'," +
-               SqlNumber(txtrate.Text) + "," +
+               SqlNumber(txtadvance.Text) + "," +
                SqlNumber(txtpendingamount.Text) + "," +
                "'" + DateTime.Now.ToString("dd-MM-yyyy") + "'," +
                "'Advance Deposit'" + "," +
