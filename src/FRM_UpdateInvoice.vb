@@ -1089,7 +1089,7 @@ Public Class FRM_UpdateInvoice
                     ddlflorname.SelectedValue = DataGridView1.SelectedRows(0).Cells("FLOOR_ID").Value.ToString
                     Dim c As String
                     c = DataGridView1.SelectedRows(0).Cells("FLOOR_ID").Value.ToString
-                    ddlflorname.SelectedValue = DataGridView1.SelectedRows(0).Cells("FLOOR_ID").Value.ToString
+                    ddlflorname.SelectedValue = CInt(DataGridView1.SelectedRows(0).Cells("FLOOR_ID").Value)
                     txtworkinsqft.Text = DataGridView1.SelectedRows(0).Cells("WORKINSQFT").Value
                     btnadd.Text = "UPDATE"
                 End If

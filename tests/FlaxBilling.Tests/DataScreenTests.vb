@@ -26,6 +26,11 @@ Public Class DataScreenTests
         GetType(DataGridView).GetMethod("OnCellMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {args})
     End Sub
 
+    ''' <summary>A control the designer keeps Private, found by its name.</summary>
+    Private Function Find(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
+        Return CType(frm.Controls.Find(name, True).Single(), T)
+    End Function
+
     <Fact>
     Public Sub ConsultantDetailsAddsRefusesUpdatesDeletesAndReUses()
         Using frm As New PrintTypeMaster
@@ -91,5 +96,35 @@ Public Class DataScreenTests
             Assert.Equal("", frm.txtnewgstno.Text)
             Assert.Equal("29ABCDE1234F1Z5", Rows("SELECT GST_NO FROM TBL_GST WHERE GST_ID=1")(0)(0))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub UpdateBillEditsAndAddsFloorLines()
+        MakeBill(1, New Date(2026, 1, 5), 1000, 10, 3000)
+        MakeBill(2, New Date(2026, 1, 6), 500, 20, 0)
+        Using frm As New FRM_UpdateInvoice("NEW", 0)
+            frm.Show()
+            frm.txtbillno.Text = "1"
+            Find(Of Button)(frm, "btnsearch").PerformClick()
+            Assert.Equal({"Consultant", "Client 1", "Street 1"}, {frm.ddlarchitectname.Text, frm.ddlclientname.Text, frm.txtaddress.Text})
+            Assert.Equal({"10000", "3000", "7000.00"}, {frm.txtfinalamount.Text, frm.txtadvance.Text, frm.txtpendingamount.Text})
+
+            frm.ddlflorname.SelectedIndex = 2
+            frm.txtworkinsqft.Text = "300"
+            Assert.Empty(Answering(Sub() Find(Of Button)(frm, "btnadd").PerformClick()))
+            ClickRow(frm.DataGridView1, 0)
+            Assert.Equal({"Floor 1", "1000"}, {frm.ddlflorname.Text, frm.txtworkinsqft.Text})
+            frm.txtworkinsqft.Text = "1200"
+            Assert.Equal({"Record Update Successfully"}, Answering(Sub() Find(Of Button)(frm, "btnadd").PerformClick()))
+            Assert.Equal({"1500.00", "15000.00", "12000.00"}, {frm.txttotalsqft.Text, frm.txtfinalamount.Text, frm.txtpendingamount.Text})
+
+            Assert.Equal({"Do You Want To Update Bill"}, Answering(Sub() frm.btnsaveprint.PerformClick()))
+        End Using
+        Application.OpenForms.OfType(Of ShowReport)().Single().Close()
+        Assert.Equal({1500D, 15000D, 3000D}, Rows("SELECT TOTAL_SQFT,FINAL_AMOUNT,ADVANCE FROM TBL_BILL_HEADER WHERE BILL_NO=1")(0).ItemArray.Select(Function(v) CDec(v)))
+        Assert.Equal({"101:1200", "102:300"}, Rows("SELECT FLOOR_ID,WORKINSQFT FROM TBL_BILL_DETAIL WHERE BILL_NO=1 ORDER BY FLOOR_ID").Cast(Of DataRow).Select(Function(r) r(0) & ":" & r(1)))
+        ' Each save logs the advance standing and the balance left, as the create screen does.
+        Dim pay = Rows("SELECT DEBIT,CREDIT,PAY_DESC FROM TBL_PAY_DETAIL WHERE BILL_NO=1 ORDER BY PAY_ID DESC")(0)
+        Assert.Equal({"3000", "12000", "Advance Deposit"}, {CStr(pay(0)), CStr(pay(1)), pay(2)})
     End Sub
 End Class
