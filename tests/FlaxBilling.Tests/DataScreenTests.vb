@@ -31,6 +31,12 @@ Public Class DataScreenTests
         Return CType(frm.Controls.Find(name, True).Single(), T)
     End Function
 
+    ''' <summary>Picks an item of the list and raises SelectionChangeCommitted, as a user's pick does.</summary>
+    Private Sub Pick(ByVal list As ComboBox, ByVal index As Integer)
+        list.SelectedIndex = index
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+    End Sub
+
     <Fact>
     Public Sub ConsultantDetailsAddsRefusesUpdatesDeletesAndReUses()
         Using frm As New PrintTypeMaster
@@ -126,5 +132,24 @@ Public Class DataScreenTests
         ' Each save logs the advance standing and the balance left, as the create screen does.
         Dim pay = Rows("SELECT DEBIT,CREDIT,PAY_DESC FROM TBL_PAY_DETAIL WHERE BILL_NO=1 ORDER BY PAY_ID DESC")(0)
         Assert.Equal({"3000", "12000", "Advance Deposit"}, {CStr(pay(0)), CStr(pay(1)), pay(2)})
+    End Sub
+
+    <Fact>
+    Public Sub BillPaymentStatementShowsTheBillsPayments()
+        MakeBill(1, New Date(2026, 1, 5), 1000, 10, 3000, consultant:="Rao")
+        MakeBill(2, New Date(2026, 1, 6), 500, 20, 1000, consultant:="Iyer")
+        con.executequery("INSERT INTO TBL_PAY_DETAIL (BILL_NO,ARCHITECT_ID,CLIENT_ID,PAY_DATE,DEBIT,CREDIT,TRANS_DATE,PAY_DESC,ISVALID) VALUES(2,2,2,'20-01-2026',4000,5000,'20-01-2026','Cheque','Y')")
+        Using frm As New FRM_AccountStatement
+            frm.Show()
+            Pick(frm.ddlarchitectname, 2)
+            Pick(frm.ddlclientname, 1)
+            Assert.Equal({"Iyer", "Client 2", "2"}, {frm.ddlarchitectname.Text, frm.ddlclientname.Text, frm.ddlbillno.Text})
+            frm.btnprint.PerformClick()
+        End Using
+        Using report = Application.OpenForms.OfType(Of ShowReport)().Single()
+            Dim rows = CType(report.CrystalReportViewer1.ReportSource, RPT_BillStatement).Database.Tables("BILLPRINT").Data
+            Assert.Equal({"Advance Deposit 1000 9000", "Cheque 4000 5000"}, CType(rows, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("PAY_DESC") & " " & r("DEBIT") & " " & r("CREDIT")))
+            Assert.All(CType(rows, DataTable).Rows.Cast(Of DataRow), Sub(r) Assert.Equal({"Iyer", "Main Office"}, {r("ARCHITECT_NAME"), r("SHOP_NAME")}))
+        End Using
     End Sub
 End Class
