@@ -134,8 +134,8 @@ Public Class FRM_PayBill
                     FinalAmount = DataGridView1.SelectedRows.Item(0).Cells("FINAL_AMOUNT").Value
                     txtAdvance.Text = DataGridView1.SelectedRows.Item(0).Cells("ADVANCE").Value
                     AdvanceAmount = DataGridView1.SelectedRows.Item(0).Cells("ADVANCE").Value
-                    txtCreditAmount.Text = DataGridView1.SelectedRows.Item(0).Cells("PENDING_AMOUNT").Value
-                    CreditAmount = DataGridView1.SelectedRows.Item(0).Cells("PENDING_AMOUNT").Value
+                    txtCreditAmount.Text = FinalAmount - AdvanceAmount
+                    CreditAmount = FinalAmount - AdvanceAmount
                 End If
             End If
         Catch ex As Exception
