@@ -8,11 +8,10 @@ Public Class PayBillTests
         control.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
-    Private Shared Function Pick(ByVal box As ComboBox, ByVal index As Integer) As ComboBox
+    Private Shared Sub Pick(ByVal box As ComboBox, ByVal index As Integer)
         box.SelectedIndex = index
         Raise(box, "OnSelectionChangeCommitted", EventArgs.Empty)
-        Return box
-    End Function
+    End Sub
 
     ''' <summary>Clicks a button that the designer declares Private.</summary>
     Private Shared Sub Click(ByVal frm As Form, ByVal button As String)
@@ -36,6 +35,8 @@ Public Class PayBillTests
             frm.DataGridView1.Rows(0).Selected = True
             Raise(frm.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
             Assert.Equal("600", frm.txtCreditAmount.Text)
+            ' Typed a key at a time: "250." to "250.00" leave the received amount as it is, so the
+            ' balance shown is the one worked out from the clicked bill's balance.
             For Each typed In {"2", "25", "250", "250.", "250.0", "250.00"}
                 frm.txtPayAmount.Text = typed
             Next
@@ -52,6 +53,54 @@ Public Class PayBillTests
             Assert.Equal({"Please Enter Valid Pay Amount"}, Answering(Sub() Click(frm, "btnRecieveAmt")))
             Assert.Equal(650D, CDec(Scalar("SELECT ADVANCE FROM TBL_BILL_HEADER WHERE BILL_NO=7")))
             Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM TBL_PAY_DETAIL")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PaymentDetailsPrintsAReceiptAndDeletingTakesThePaymentOffTheAdvance()
+        FreshDatabase()
+        MakeBill(7, New Date(2026, 1, 5), 100, 10, 400)
+        Using frm As New FRM_PayBill
+            frm.Show()
+            Click(frm, "btnpaymentdetails")
+            Dim details = Application.OpenForms.OfType(Of FRM_PayBillDetails)().Single()
+            Try
+                Pick(details.ddlarchitectname, 1)
+                Pick(details.ddlclientname, 1)
+                Pick(details.ddlbillno, 1)
+                Assert.Equal(400D, CDec(details.DataGridView1.Rows(0).Cells("DEBIT").Value))
+                Raise(details.DataGridView1, "OnCellMouseUp", New DataGridViewCellMouseEventArgs(1, 0, 5, 5, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)))
+                details.PrintThisToolStripMenuItem.PerformClick()
+                Using shown = Application.OpenForms.OfType(Of ShowReport)().Single()
+                    Dim receipt As DataTable = CType(shown.CrystalReportViewer1.ReportSource, RptReceipt).Database.Tables("RECEIPT").Data
+                    Assert.Equal({"400", AmountInWord(400), "Consultant"}, {CDec(receipt.Rows(0)("DEBIT")).ToString(), receipt.Rows(0)("AMTINWORD"), receipt.Rows(0)("ARCHITECT_NAME")})
+                End Using
+                Dim texts = Answering(Sub() details.DeleteRowToolStripMenuItem.PerformClick())
+                Assert.Equal({"Confirm To Delete Data", "Record Delete Succesfully"}, texts)
+                Assert.Equal(0D, CDec(Scalar("SELECT ADVANCE FROM TBL_BILL_HEADER WHERE BILL_NO=7")))
+                Assert.Equal("N", Scalar("SELECT ISVALID FROM TBL_PAY_DETAIL WHERE BILL_NO=7"))
+            Finally
+                details.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConsultantPaymentIsLoggedAndTheTotalsAndStatementFollow()
+        FreshDatabase()
+        MakeBill(7, New Date(2026, 1, 5), 100, 10, 400)
+        Using frm As New FRM_PayBill1
+            frm.Show()
+            Pick(frm.ddlarchitectname, 1)
+            Assert.Equal({"1000", "400.00", "600"}, {frm.totalpending.Text, frm.totalpaid.Text, frm.txttotalpending.Text})
+            frm.txtPayAmount.Text = "100"
+            Assert.Equal({"Payment Recieved Successfully"}, Answering(Sub() Click(frm, "btnRecieveAmt")))
+            Assert.Equal({"1000", "500.00", "500"}, {frm.totalpending.Text, frm.totalpaid.Text, frm.txttotalpending.Text})
+            Click(frm, "btnpaymentdetails")
+            Using shown = Application.OpenForms.OfType(Of ShowReport)().Single()
+                Dim statement As DataTable = CType(shown.CrystalReportViewer1.ReportSource, RPT_BillStatement1).Database.Tables("BILLPRINT").Data
+                Assert.Equal({400D, 100D}, statement.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("DEBIT"))))
+            End Using
         End Using
     End Sub
 End Class
