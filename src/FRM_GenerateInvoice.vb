@@ -785,7 +785,7 @@ Public Class FRM_GenerateInvoice
                     rowindex = DataGridView1.SelectedRows(0).Cells("S.NO").Value - 1
                     ddlflorname.SelectedValue = DataGridView1.SelectedRows(0).Cells("S.NO").Value.ToString
                     Dim floorid As String = DataGridView1.SelectedRows(0).Cells("FLOOR_ID").Value.ToString
-                    ddlflorname.SelectedValue = DataGridView1.SelectedRows(0).Cells("FLOOR_ID").Value.ToString
+                    ddlflorname.SelectedValue = CInt(DataGridView1.SelectedRows(0).Cells("FLOOR_ID").Value)
                     txtworkinsqft.Text = DataGridView1.SelectedRows(0).Cells("WORKINSQFT").Value
                     btnadd.Text = "UPDATE"
                 End If

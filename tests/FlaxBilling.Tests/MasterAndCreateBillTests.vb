@@ -41,6 +41,8 @@ Public Class MasterAndCreateBillTests
             Assert.Equal({"Record Insert Successfully"}, Answering(Sub() frm.btnsave.PerformClick()))
             Assert.Equal("Mehta", frm.DataGridView1.Rows(0).Cells("CLIENT_NAME").Value)
             Assert.Equal("Rao", frm.DataGridView1.Rows(0).Cells("ARCHITECT_NAME").Value)
+            ClickRow(frm.DataGridView1, 0)
+            Assert.Equal({"Rao", "12 Park Road", "UPDATE"}, {frm.ddlarchitectname.Text, frm.txtsubject.Text, frm.btnsave.Text})
 
             Using bill = Invoice()
                 Choose(bill.ddlarchitectname, 1)
@@ -117,8 +119,15 @@ Public Class MasterAndCreateBillTests
             Choose(bill.ddlarchitectname, 1)
             Choose(bill.ddlclientname, 1)
             Choose(bill.ddlflorname, 2)
+            bill.txtworkinsqft.Text = "1000"
+            Dim add = CType(bill.Controls.Find("btnadd", True)(0), Button)
+            add.PerformClick()
+            ' The line clicked is loaded for correction, its floor chosen again.
+            Choose(bill.ddlflorname, 1)
+            ClickRow(bill.DataGridView1, 0)
+            Assert.Equal("Ground Floor", bill.ddlflorname.Text)
             bill.txtworkinsqft.Text = "1200"
-            CType(bill.Controls.Find("btnadd", True)(0), Button).PerformClick()
+            Answering(Sub() add.PerformClick())
             bill.txtrate.Text = "10"
             bill.txtcgstnum.Text = "9"
             bill.txtsgstnum.Text = "9"
