@@ -126,7 +126,7 @@ Partial Class FRM_FLOOR_DETAILS
         Me.btnprint.FlatAppearance.MouseOverBackColor = System.Drawing.Color.DarkOliveGreen
         Me.btnprint.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnprint.Font = New System.Drawing.Font("Lucida Console", 14.25!)
-        Me.btnprint.ForeColor = System.Drawing.Color.Transparent
+        Me.btnprint.ForeColor = System.Drawing.Color.White
         Me.btnprint.Location = New System.Drawing.Point(345, 108)
         Me.btnprint.Name = "btnprint"
         Me.btnprint.Size = New System.Drawing.Size(127, 31)

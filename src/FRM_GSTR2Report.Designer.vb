@@ -26,14 +26,10 @@ Partial Class FRM_GSTR2Report
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(130, 3)
-        Me.Label5.Size = New System.Drawing.Size(215, 32)
         Me.Label5.Text = "GSTR2 REPORT"
         '
         'FRM_GSTR2Report
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.ClientSize = New System.Drawing.Size(481, 124)
         Me.Name = "FRM_GSTR2Report"
         Me.Text = "GSTR2 Report"
         Me.ResumeLayout(False)
