@@ -9,17 +9,6 @@ Public Class DataScreenTests
         FreshDatabase()
     End Sub
 
-    Private Function Rows(ByVal sql As String) As DataRowCollection
-        Return con.fill(sql).Tables(0).Rows
-    End Function
-
-    ''' <summary>Selects the grid row and raises CellClick, as a left click on it does.</summary>
-    Private Sub ClickRow(ByVal grid As DataGridView, ByVal index As Integer)
-        grid.ClearSelection()
-        grid.Rows(index).Selected = True
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, index)})
-    End Sub
-
     ''' <summary>Raises CellMouseUp with the right button, as a right click on the row does.</summary>
     Private Sub RightClickRow(ByVal grid As DataGridView, ByVal index As Integer)
         Dim args As New DataGridViewCellMouseEventArgs(1, index, 5, 5, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
@@ -30,12 +19,6 @@ Public Class DataScreenTests
     Private Function Find(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
         Return CType(frm.Controls.Find(name, True).Single(), T)
     End Function
-
-    ''' <summary>Picks an item of the list and raises SelectionChangeCommitted, as a user's pick does.</summary>
-    Private Sub Pick(ByVal list As ComboBox, ByVal index As Integer)
-        list.SelectedIndex = index
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
-    End Sub
 
     <Fact>
     Public Sub ConsultantDetailsAddsRefusesUpdatesDeletesAndReUses()

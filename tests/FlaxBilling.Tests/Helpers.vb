@@ -35,6 +35,24 @@ Public Module Helpers
         End Try
         Return texts
     End Function
+    ''' <summary>Picks item index of the list and raises SelectionChangeCommitted, as a user's pick does.</summary>
+    Public Sub Pick(ByVal list As ComboBox, ByVal index As Integer)
+        list.SelectedIndex = index
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Selects the grid row and raises CellClick, as a left click on it does.</summary>
+    Public Sub ClickRow(ByVal grid As DataGridView, ByVal index As Integer)
+        grid.ClearSelection()
+        grid.Rows(index).Selected = True
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, index)})
+    End Sub
+
+    ''' <summary>The rows that sql reads from the database.</summary>
+    Public Function Rows(ByVal sql As String) As List(Of DataRow)
+        Return CType(New DBConectivity().fill(sql), DataSet).Tables(0).Rows.Cast(Of DataRow).ToList()
+    End Function
+
     ''' <summary>
     ''' Writes a consultant, a client of theirs, a floor and one bill of a single floor line, with the
     ''' SQL that FRM_GenerateInvoice sends; taxes are percentages. Returns the consultant's id.

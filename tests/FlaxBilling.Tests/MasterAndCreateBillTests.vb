@@ -2,24 +2,8 @@
 ''' Client Details, Floor Details and Create Bill, driven through their forms.
 ''' </summary>
 Public Class MasterAndCreateBillTests
-    ''' <summary>A user's pick in a combo: SelectionChangeCommitted fires only then.</summary>
-    Private Shared Sub Choose(ByVal combo As ComboBox, ByVal index As Integer)
-        combo.SelectedIndex = index
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(combo, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function Names(ByVal combo As ComboBox) As List(Of String)
         Return combo.Items.Cast(Of DataRowView).Select(Function(r) r(1).ToString).ToList()
-    End Function
-
-    Private Shared Sub ClickRow(ByVal grid As DataGridView, ByVal index As Integer)
-        grid.ClearSelection()
-        grid.Rows(index).Selected = True
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, index)})
-    End Sub
-
-    Private Shared Function Rows(ByVal sql As String) As List(Of DataRow)
-        Return CType(New DBConectivity().fill(sql), DataSet).Tables(0).Rows.Cast(Of DataRow).ToList()
     End Function
 
     Private Shared Function Invoice() As FRM_GenerateInvoice
@@ -45,9 +29,9 @@ Public Class MasterAndCreateBillTests
             Assert.Equal({"Rao", "12 Park Road", "UPDATE"}, {frm.ddlarchitectname.Text, frm.txtsubject.Text, frm.btnsave.Text})
 
             Using bill = Invoice()
-                Choose(bill.ddlarchitectname, 1)
+                Pick(bill.ddlarchitectname, 1)
                 Assert.Equal({"- ENTER CLIENT NAME -", "Mehta"}, Names(bill.ddlclientname))
-                Choose(bill.ddlclientname, 1)
+                Pick(bill.ddlclientname, 1)
                 Assert.Equal("12 Park Road", bill.txtaddress.Text)
             End Using
 
@@ -56,7 +40,7 @@ Public Class MasterAndCreateBillTests
             Assert.Equal("N", frm.DataGridView1.Rows(0).Cells("ISVALID").Value)
         End Using
         Using bill = Invoice()
-            Choose(bill.ddlarchitectname, 1)
+            Pick(bill.ddlarchitectname, 1)
             Assert.Equal({"- ENTER CLIENT NAME -"}, Names(bill.ddlclientname))
         End Using
     End Sub
@@ -116,14 +100,14 @@ Public Class MasterAndCreateBillTests
         con.executequery("INSERT INTO TBL_FLOOR_MASTER(FLOOR_NAME,ISVALID) VALUES ('Ground Floor','Y')")
         Using bill = Invoice()
             Assert.Equal("1", bill.txtbillno.Text)
-            Choose(bill.ddlarchitectname, 1)
-            Choose(bill.ddlclientname, 1)
-            Choose(bill.ddlflorname, 2)
+            Pick(bill.ddlarchitectname, 1)
+            Pick(bill.ddlclientname, 1)
+            Pick(bill.ddlflorname, 2)
             bill.txtworkinsqft.Text = "1000"
             Dim add = CType(bill.Controls.Find("btnadd", True)(0), Button)
             add.PerformClick()
             ' The line clicked is loaded for correction, its floor chosen again.
-            Choose(bill.ddlflorname, 1)
+            Pick(bill.ddlflorname, 1)
             ClickRow(bill.DataGridView1, 0)
             Assert.Equal("Ground Floor", bill.ddlflorname.Text)
             bill.txtworkinsqft.Text = "1200"

@@ -8,11 +8,6 @@ Public Class PayBillTests
         control.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
-    Private Shared Sub Pick(ByVal box As ComboBox, ByVal index As Integer)
-        box.SelectedIndex = index
-        Raise(box, "OnSelectionChangeCommitted", EventArgs.Empty)
-    End Sub
-
     ''' <summary>Clicks a button that the designer declares Private.</summary>
     Private Shared Sub Click(ByVal frm As Form, ByVal button As String)
         CType(frm.GetType().GetProperty(button, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), Button).PerformClick()

@@ -17,12 +17,6 @@ Public Class ReportScreensTests
         Return report.Database.Tables(table).Data.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("BILL_NO"))).ToArray()
     End Function
 
-    ''' <summary>Picks item index as a user does, raising SelectionChangeCommitted.</summary>
-    Private Sub Choose(ByVal combo As ComboBox, ByVal index As Integer)
-        combo.SelectedIndex = index
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(combo, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub PendingReportListsUnpaidBillsAndFindsOneConsultants()
         FreshDatabase()
@@ -86,10 +80,10 @@ Public Class ReportScreensTests
         Using f As New FRM_FLOOR_DETAILS
             f.Show()
             Assert.Equal({"Please select Consultant Enginere"}, Answering(Sub() f.btnprint.PerformClick()))
-            Choose(f.ddlarchitectname, 2)
-            Choose(f.ddlclientname, 1)
+            Pick(f.ddlarchitectname, 2)
+            Pick(f.ddlclientname, 1)
             Assert.Equal({"Please Select Bill No"}, Answering(Sub() f.btnprint.PerformClick()))
-            Choose(f.ddlbillno, 1)
+            Pick(f.ddlbillno, 1)
             f.btnprint.PerformClick()
         End Using
         Dim report = Assert.IsType(Of RPT_FLOOR_DETAILS)(ShownReport())
