@@ -215,9 +215,8 @@ Public Class FRM_GenerateInvoice
             count = DataGridView1.Rows.Count()
             Dim floorid As Integer
             floorid = ddlflorname.SelectedValue.ToString
-            ' S.No is the number of rows before this one is added, and CellClick relies on S.No −
-            ' 1 being the row's index. InsertIntoBillDetail reads the floor ID from column 3 by
-            ' position, so the column order here must not change.
+            ' InsertIntoBillDetail reads the floor ID from column 3 by position, so the column
+            ' order here must not change.
             Dim row As String() = New String(4) {count, ddlflorname.Text.ToString, txtworkinsqft.Text.ToString, ddlflorname.SelectedValue.ToString, "A"}
             DataGridView1.Rows.Add(row)
             DataGridView1.Columns(3).Visible = False
@@ -779,10 +778,7 @@ Public Class FRM_GenerateInvoice
         Try
             If DataGridView1.Rows.Count > 0 Then
                 If DataGridView1.SelectedRows.Count > 0 Then
-                    ' S.No holds the row count from when the row was added, so S.No − 1 is taken
-                    ' as the row's index. For example, S.No 3 points at row 2. The UPDATE branch
-                    ' of btnadd_Click writes back to this index.
-                    rowindex = DataGridView1.SelectedRows(0).Cells("S.NO").Value - 1
+                    rowindex = DataGridView1.SelectedRows(0).Index
                     ddlflorname.SelectedValue = DataGridView1.SelectedRows(0).Cells("S.NO").Value.ToString
                     Dim floorid As String = DataGridView1.SelectedRows(0).Cells("FLOOR_ID").Value.ToString
                     ddlflorname.SelectedValue = CInt(DataGridView1.SelectedRows(0).Cells("FLOOR_ID").Value)

@@ -199,7 +199,7 @@ Public Class FRM_PayBillDetails
                     MessageBox.Show("Record Delete Succesfully", "OK", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     ' The row is taken out of the grid directly, without loading the payments
                     ' again.
-                    DataGridView1.Rows.Remove(DataGridView1.SelectedRows(0))
+                    DataGridView1.SelectedRows(0).DataBoundItem.Delete()
                 End If
             End If
 

@@ -1085,7 +1085,7 @@ Public Class FRM_UpdateInvoice
 
             If DataGridView1.Rows.Count > 0 Then
                 If DataGridView1.SelectedRows.Count > 0 Then
-                    rowindex = DataGridView1.SelectedRows(0).Cells("NO").Value - 1
+                    rowindex = DataGridView1.SelectedRows(0).Index
                     ddlflorname.SelectedValue = DataGridView1.SelectedRows(0).Cells("FLOOR_ID").Value.ToString
                     Dim c As String
                     c = DataGridView1.SelectedRows(0).Cells("FLOOR_ID").Value.ToString

@@ -9,12 +9,6 @@ Public Class DataScreenTests
         FreshDatabase()
     End Sub
 
-    ''' <summary>Raises CellMouseUp with the right button, as a right click on the row does.</summary>
-    Private Sub RightClickRow(ByVal grid As DataGridView, ByVal index As Integer)
-        Dim args As New DataGridViewCellMouseEventArgs(1, index, 5, 5, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
-        GetType(DataGridView).GetMethod("OnCellMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {args})
-    End Sub
-
     ''' <summary>A control the designer keeps Private, found by its name.</summary>
     Private Function Find(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
         Return CType(frm.Controls.Find(name, True).Single(), T)
@@ -115,6 +109,27 @@ Public Class DataScreenTests
         ' Each save logs the advance standing and the balance left, as the create screen does.
         Dim pay = Rows("SELECT DEBIT,CREDIT,PAY_DESC FROM TBL_PAY_DETAIL WHERE BILL_NO=1 ORDER BY PAY_ID DESC")(0)
         Assert.Equal({"3000", "12000", "Advance Deposit"}, {CStr(pay(0)), CStr(pay(1)), pay(2)})
+    End Sub
+
+    <Fact>
+    Public Sub UpdateBillEditsTheClickedLineAfterAnotherIsRemoved()
+        MakeBill(1, New Date(2026, 1, 5), 100, 10, 0)
+        con.executequery("INSERT INTO TBL_BILL_DETAIL(BILL_NO,FLOOR_ID,WORKINSQFT,ISVALID) VALUES (1,101,200,'Y')")
+        con.executequery("INSERT INTO TBL_BILL_DETAIL(BILL_NO,FLOOR_ID,WORKINSQFT,ISVALID) VALUES (1,101,300,'Y')")
+        Using frm As New FRM_UpdateInvoice("NEW", 0)
+            frm.Show()
+            frm.txtbillno.Text = "1"
+            Find(Of Button)(frm, "btnsearch").PerformClick()
+            RightClickRow(frm.DataGridView1, 0)
+            Answering(Sub() Raise(frm.ContextMenuStrip1, "OnClick", EventArgs.Empty))
+            ClickRow(frm.DataGridView1, 1)
+            Assert.Equal("300", frm.txtworkinsqft.Text)
+            frm.txtworkinsqft.Text = "350"
+            Answering(Sub() Find(Of Button)(frm, "btnadd").PerformClick())
+            Answering(Sub() frm.btnsaveprint.PerformClick())
+        End Using
+        Application.OpenForms.OfType(Of ShowReport)().Single().Close()
+        Assert.Equal({200D, 350D}, Rows("SELECT WORKINSQFT FROM TBL_BILL_DETAIL WHERE BILL_NO=1 AND ISVALID='Y' ORDER BY ID").Select(Function(r) CDec(r(0))))
     End Sub
 
     <Fact>

@@ -48,6 +48,16 @@ Public Module Helpers
         GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, index)})
     End Sub
 
+    ''' <summary>Raises an event of a control the way a user's action does (OnCellClick, OnClick, ...).</summary>
+    Public Sub Raise(ByVal control As Control, ByVal onEvent As String, ByVal e As EventArgs)
+        control.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>Raises CellMouseUp with the right button on the row, as a right click on it does.</summary>
+    Public Sub RightClickRow(ByVal grid As DataGridView, ByVal index As Integer)
+        Raise(grid, "OnCellMouseUp", New DataGridViewCellMouseEventArgs(1, index, 5, 5, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)))
+    End Sub
+
     ''' <summary>The rows that sql reads from the database.</summary>
     Public Function Rows(ByVal sql As String) As List(Of DataRow)
         Return CType(New DBConectivity().fill(sql), DataSet).Tables(0).Rows.Cast(Of DataRow).ToList()

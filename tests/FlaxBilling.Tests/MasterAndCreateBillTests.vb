@@ -90,15 +90,20 @@ Public Class MasterAndCreateBillTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub CreateBillWritesTheBillWithTaxAndAdvance()
+    ''' <summary>A fresh database with a consultant, a client of theirs and two floors, and Create Bill open on it.</summary>
+    Private Shared Function InvoiceForAClient() As FRM_GenerateInvoice
         FreshDatabase()
         Dim con As New DBConectivity
         con.executequery("INSERT INTO TBL_ARCHITECT_MASTER(ARCHITECT_NAME,ISVALID) VALUES ('Rao','Y')")
         con.executequery("INSERT INTO TBL_CLIENT_MASTER(ARCHITECT_ID,CLIENT_NAME,SUBJECT,ISVALID,BILLYN) VALUES (1,'Mehta','12 Park Road','Y','Y')")
         con.executequery("INSERT INTO TBL_FLOOR_MASTER(FLOOR_NAME,ISVALID) VALUES ('Lump Sum','Y')")
         con.executequery("INSERT INTO TBL_FLOOR_MASTER(FLOOR_NAME,ISVALID) VALUES ('Ground Floor','Y')")
-        Using bill = Invoice()
+        Return Invoice()
+    End Function
+
+    <Fact>
+    Public Sub CreateBillWritesTheBillWithTaxAndAdvance()
+        Using bill = InvoiceForAClient()
             Assert.Equal("1", bill.txtbillno.Text)
             Pick(bill.ddlarchitectname, 1)
             Pick(bill.ddlclientname, 1)
@@ -139,6 +144,27 @@ Public Class MasterAndCreateBillTests
         shown.Close()
         Using bill = Invoice()
             Assert.Equal("2", bill.txtbillno.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CreateBillEditsTheClickedLineAfterAnotherIsRemoved()
+        Using bill = InvoiceForAClient()
+            Pick(bill.ddlarchitectname, 1)
+            Pick(bill.ddlclientname, 1)
+            Dim add = CType(bill.Controls.Find("btnadd", True)(0), Button)
+            For Each sqft In {"100", "200", "300"}
+                Pick(bill.ddlflorname, 2)
+                bill.txtworkinsqft.Text = sqft
+                add.PerformClick()
+            Next
+            RightClickRow(bill.DataGridView1, 0)
+            Answering(Sub() Raise(bill.ContextMenuStrip1, "OnClick", EventArgs.Empty))
+            ClickRow(bill.DataGridView1, 1)
+            bill.txtworkinsqft.Text = "350"
+            Assert.Equal({"Record Update Successfully"}, Answering(Sub() add.PerformClick()))
+            Assert.Equal({"200", "350"}, bill.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("WORKINSQFT").Value)))
+            Assert.Equal("550.00", bill.txttotalsqft.Text)
         End Using
     End Sub
 End Class

@@ -3,11 +3,6 @@
 ''' Consultant (FRM_PayBill1), driven as a user drives them.
 ''' </summary>
 Public Class PayBillTests
-    ''' <summary>Raises an event of a control the way a user's action does (OnCellClick, ...).</summary>
-    Private Shared Sub Raise(ByVal control As Control, ByVal onEvent As String, ByVal e As EventArgs)
-        control.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
-    End Sub
-
     ''' <summary>Clicks a button that the designer declares Private.</summary>
     Private Shared Sub Click(ByVal frm As Form, ByVal button As String)
         CType(frm.GetType().GetProperty(button, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), Button).PerformClick()
@@ -64,7 +59,7 @@ Public Class PayBillTests
                 Pick(details.ddlclientname, 1)
                 Pick(details.ddlbillno, 1)
                 Assert.Equal(400D, CDec(details.DataGridView1.Rows(0).Cells("DEBIT").Value))
-                Raise(details.DataGridView1, "OnCellMouseUp", New DataGridViewCellMouseEventArgs(1, 0, 5, 5, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)))
+                RightClickRow(details.DataGridView1, 0)
                 details.PrintThisToolStripMenuItem.PerformClick()
                 Using shown = Application.OpenForms.OfType(Of ShowReport)().Single()
                     Dim receipt As DataTable = CType(shown.CrystalReportViewer1.ReportSource, RptReceipt).Database.Tables("RECEIPT").Data
@@ -77,6 +72,31 @@ Public Class PayBillTests
             Finally
                 details.Close()
             End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeletingTwoPaymentsInARowTakesOutEachRowOnce()
+        FreshDatabase()
+        MakeBill(7, New Date(2026, 1, 5), 2000, 10, 5000)
+        Dim con As New DBConectivity
+        For Each paid In {8000, 10600}
+            con.executequery("INSERT INTO TBL_PAY_DETAIL (BILL_NO,ARCHITECT_ID,CLIENT_ID,PAY_DATE,DEBIT,CREDIT,TRANS_DATE,PAY_DESC,ISVALID) VALUES(7,7,7,'06-01-2026'," & paid & ",0,'06-01-2026','Payment','Y')")
+        Next
+        con.executequery("UPDATE TBL_BILL_HEADER SET ADVANCE=23600 WHERE BILL_NO=7")
+        Using details As New FRM_PayBillDetails
+            details.Show()
+            Pick(details.ddlarchitectname, 1)
+            Pick(details.ddlclientname, 1)
+            Pick(details.ddlbillno, 1)
+            Dim debits = Function() details.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CDec(r.Cells("DEBIT").Value)).ToList()
+            ' The 8000 row, then the row that stands second after it has gone.
+            For Each expected In {({5000D, 10600D}, 15600D), ({5000D}, 5000D)}
+                RightClickRow(details.DataGridView1, 1)
+                Answering(Sub() details.DeleteRowToolStripMenuItem.PerformClick())
+                Assert.Equal(expected.Item1, debits())
+                Assert.Equal(expected.Item2, CDec(Scalar("SELECT ADVANCE FROM TBL_BILL_HEADER WHERE BILL_NO=7")))
+            Next
         End Using
     End Sub
 
