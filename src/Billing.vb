@@ -58,6 +58,7 @@ Public Class Billing
                     txtbillno.Text = a + 1
                 End If
             End While
+            dr.Close()
         Catch ex As Exception
 
         End Try
@@ -250,10 +251,17 @@ Public Class Billing
                 sum += Decimal.Parse(row.Cells(7).Value)
             Next
             txttotalamount.Text = sum.ToString("0.00")
-            txtfinalamount.Text = sum.ToString("0.00")
-            ' tempfinalamt keeps the amount before design charges, which calculatefinalamt adds
+            Dim vatamt As Decimal = 0
+            If CheckBox1.Checked Then
+                ' The chosen rate is applied to the new total before the base is rebuilt.
+                combovat_SelectedIndexChanged(combovat, EventArgs.Empty)
+                Decimal.TryParse(txtvatamount.Text.Trim, vatamt)
+            End If
+            ' tempfinalamt keeps the total plus VAT before design charges, which calculatefinalamt adds
             ' back on every change.
-            tempfinalamt.Text = sum.ToString("0.00")
+            tempfinalamt.Text = (sum + vatamt).ToString("0.00")
+            txtfinalamount.Text = tempfinalamt.Text
+            calculatefinalamt()
         Catch ex As Exception
 
         End Try
@@ -288,7 +296,8 @@ Public Class Billing
             RefressData()
             comboprinttype.Focus()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK)
+            Throw
         End Try
 
     End Sub
@@ -347,7 +356,7 @@ Public Class Billing
         Try
 
             ' An advance larger than the final amount is refused before any other check runs.
-            If Decimal.Parse(txtadvance.Text.Trim) > Decimal.Parse(txtfinalamount.Text.Trim) Then
+            If txtadvance.Text.Trim <> "" AndAlso Decimal.Parse(txtadvance.Text.Trim) > Decimal.Parse(txtfinalamount.Text.Trim) Then
                 MessageBox.Show("Amount Must Not Be Greater Than Total", "ERROR", MessageBoxButtons.OK)
                 Exit Sub
             End If
@@ -456,7 +465,7 @@ Public Class Billing
 
                 End If
                 If Not CheckBox1.Checked Then
-                    Dim billno As Integer = txtbillno.Text.Trim
+                    Dim billno As Integer = Val(txtbillno.Text.Trim)
                 End If
                 Me.Refresh()
                 Me.Close()
@@ -468,7 +477,7 @@ Public Class Billing
 
                 End Try
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK)
             End Try
         Catch ex As Exception
 
@@ -499,6 +508,7 @@ Public Class Billing
             cmd.ExecuteNonQuery()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "ERROR", MessageBoxButtons.OK)
 
         End Try
 
