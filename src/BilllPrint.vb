@@ -19,6 +19,18 @@ Public Class BilllPrint
         Catch ex As Exception
         End Try
     End Sub
+    Private Sub BilllPrint_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ShowReport(Nothing)
+        constr.Dispose()
+    End Sub
+    Private Sub ShowReport(ByVal rptdoc As ReportDocument)
+        Dim old As ReportDocument = TryCast(Me.CrystalReportViewer1.ReportSource, ReportDocument)
+        Me.CrystalReportViewer1.ReportSource = rptdoc
+        If old IsNot Nothing Then
+            old.Close()
+            old.Dispose()
+        End If
+    End Sub
     Private Sub btnfindbill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfindbill.Click
         Try
             fillreport()
@@ -32,7 +44,7 @@ Public Class BilllPrint
                 ' connection open.
                 constr.Open()
             End If
-            Dim rptdoc As ReportDocument = New ReportDocument
+            Dim rptdoc As ReportDocument
             ' The text converts to Integer here; empty or non-numeric input throws, and the viewer
             ' keeps its previous report.
             billno = txtbillno.Text.Trim
@@ -58,13 +70,14 @@ Public Class BilllPrint
             If VatDet = "-" Then
                 rptdoc = New small
                 rptdoc.SetDataSource(ds)
-                Me.CrystalReportViewer1.ReportSource = rptdoc
+                ShowReport(rptdoc)
             Else
                 rptdoc = New VATsmall
                 rptdoc.SetDataSource(ds)
-                Me.CrystalReportViewer1.ReportSource = rptdoc
+                ShowReport(rptdoc)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class

@@ -39,6 +39,11 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
                 Database.Tables(dt.TableName).SetDataSource(dt)
             Next
         End Sub
+
+        ''' <summary>Lets go of the bound tables.</summary>
+        Public Sub Close()
+            Database.Tables.Clear()
+        End Sub
     End Class
 
     Public Class ReportClass

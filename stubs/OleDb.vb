@@ -56,6 +56,10 @@ Namespace Global.System.Data.OleDb
             Sqlite = Nothing
         End Sub
 
+        Public Sub Dispose()
+            Close()
+        End Sub
+
         ''' <summary>
         ''' The "Data Source" part of the ACE connection string, with backslashes made '/'.
         ''' </summary>
