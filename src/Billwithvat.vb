@@ -17,6 +17,7 @@ Public Class Billwithvat
             ' The screen fills its report on load, without waiting for a search.
             fillmaxbillno()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub fillmaxbillno()
@@ -32,16 +33,20 @@ Public Class Billwithvat
             sql = "select * from TBL_BILL_HEADER order by BILL_NO"
             cmd = New OleDbCommand(sql, constr)
             dr = cmd.ExecuteReader()
-            Do While dr.Read()
-                ' Read by position, so a change to the table's column order changes what is read.
-                billno = dr.Item(1)
-                txtname.Text = billno
-            Loop
-            dr.Close()
+            Try
+                Do While dr.Read()
+                    ' Read by position, so a change to the table's column order changes what is read.
+                    billno = dr.Item(1)
+                    txtname.Text = billno
+                Loop
+            Finally
+                dr.Close()
+            End Try
             ' The reader is closed first so the report queries run on the connection with no
             ' reader still open.
             fillreport()
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Private Sub fillreport()
@@ -49,7 +54,7 @@ Public Class Billwithvat
             If constr.State <> ConnectionState.Open Then
                 constr.Open()
             End If
-            Dim rptdoc As ReportDocument = New ReportDocument
+            Dim rptdoc As ReportDocument
             Dim da As New OleDbDataAdapter("SELECT * FROM `TBL_BILL_HEADER` WHERE BILL_NO = ?", constr)
             ' OLE DB binds "?" by position, not name; the trimmed text is sent as a string.
             da.SelectCommand.Parameters.AddWithValue("?", txtname.Text.Trim)
@@ -69,9 +74,15 @@ Public Class Billwithvat
             ' Always the VAT layout; the header's Vat value is not checked here.
             rptdoc = New VATsmall
             rptdoc.SetDataSource(ds)
+            Dim oldrpt As ReportDocument = TryCast(Me.CrystalReportViewer1.ReportSource, ReportDocument)
             Me.CrystalReportViewer1.ReportSource = rptdoc
+            If oldrpt IsNot Nothing Then
+                oldrpt.Close()
+                oldrpt.Dispose()
+            End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -80,5 +91,15 @@ Public Class Billwithvat
             fillreport()
         Catch ex As Exception
         End Try
+    End Sub
+
+    Private Sub Billwithvat_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        Dim oldrpt As ReportDocument = TryCast(Me.CrystalReportViewer1.ReportSource, ReportDocument)
+        Me.CrystalReportViewer1.ReportSource = Nothing
+        If oldrpt IsNot Nothing Then
+            oldrpt.Close()
+            oldrpt.Dispose()
+        End If
+        constr.Dispose()
     End Sub
 End Class
