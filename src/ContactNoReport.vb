@@ -51,8 +51,12 @@ Public Class ContactNoReport
             rpt = New rptPendingAmount
             rpt.SetDataSource(ds)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
+    End Sub
+
+    Private Sub ContactNoReport_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        constr.Dispose()
     End Sub
 
 End Class
