@@ -28,12 +28,10 @@ Public Class DBConectivity
             openconetion()
             cmd = New OleDbCommand(s, constr)
             da = New OleDbDataAdapter(cmd)
-            ' On any failure the error is dropped and the caller gets an empty or partly filled
-            ' DataSet.
+            ' On any failure the error is passed on to the caller.
             da.Fill(dst)
+        Finally
             closeconection()
-        Catch ex As Exception
-
         End Try
         Return dst
     End Function
@@ -42,11 +40,10 @@ Public Class DBConectivity
         Try
             openconetion()
             cmd = New OleDbCommand(s, constr)
-            ' Errors are not passed to the caller, so a statement that fails looks the same as one
-            ' that ran.
+            ' Errors are passed on to the caller.
             cmd.ExecuteNonQuery()
+        Finally
             closeconection()
-        Catch ex As Exception
         End Try
     End Function
 
