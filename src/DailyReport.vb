@@ -41,7 +41,9 @@ Public Class DailyReport
             ' This line puts the filled report into the viewer, which fills the whole form.
             CrystalReportViewer1.ReportSource = rpt
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+        Finally
+            constr.Close()
         End Try
     End Sub
 
