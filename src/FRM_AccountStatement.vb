@@ -35,7 +35,11 @@ Public Class FRM_AccountStatement
 
         Try
             Call FillArchitectName()
-            Call FillClientName()
+            If (ddlarchitectname.SelectedIndex > 0) Then
+                Call FillClientName()
+            Else
+                ddlclientname.Enabled = False
+            End If
         Catch ex As Exception
 
         End Try
@@ -157,9 +161,13 @@ Public Class FRM_AccountStatement
     Private Sub FillBillNo()
         Try
             Dim ds As DataSet = CType(con.fill("SELECT BILL_NO FROM TBL_BILL_HEADER WHERE ARCHITECT_ID=" + ddlarchitectname.SelectedValue.ToString + " AND CLIENT_ID= " + ddlclientname.SelectedValue.ToString + " AND ISVALID ='Y'"), DataSet)
+            ds.Tables(0).Columns.Add("BILL_TEXT", GetType(String))
+            For Each billRow As DataRow In ds.Tables(0).Rows
+                billRow(1) = billRow(0).ToString
+            Next
             ddlbillno.DataSource = ds.Tables(0)
             ddlbillno.ValueMember = ds.Tables(0).Columns(0).ToString
-            ddlbillno.DisplayMember = ds.Tables(0).Columns(0).ToString
+            ddlbillno.DisplayMember = ds.Tables(0).Columns(1).ToString
             Dim row As DataRow = ds.Tables(0).NewRow()
             row(1) = "- SELECT BILL NO -"
             ds.Tables(0).Rows.InsertAt(row, 0)
@@ -184,6 +192,10 @@ Public Class FRM_AccountStatement
                 MessageBox.Show("Please Select Client Name", "ERROR", System.Windows.Forms.MessageBoxButtons.OK)
                 Exit Sub
             End If
+            If ddlbillno.SelectedIndex <= 0 Then
+                MessageBox.Show("Please Select Bill No", "ERROR", System.Windows.Forms.MessageBoxButtons.OK)
+                Exit Sub
+            End If
 
             ' These are inner joins driven by payment rows, so a bill with no payment lines
             ' returns no rows. Payments come out in payment date order.
@@ -195,7 +207,7 @@ Public Class FRM_AccountStatement
             Me.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "ERROR", System.Windows.Forms.MessageBoxButtons.OK)
         End Try
 
     End Sub

@@ -141,6 +141,7 @@ Public Class DataScreenTests
             frm.Show()
             Pick(frm.ddlarchitectname, 2)
             Pick(frm.ddlclientname, 1)
+            Pick(frm.ddlbillno, 1)
             Assert.Equal({"Iyer", "Client 2", "2"}, {frm.ddlarchitectname.Text, frm.ddlclientname.Text, frm.ddlbillno.Text})
             frm.btnprint.PerformClick()
         End Using
