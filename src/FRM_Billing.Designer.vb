@@ -210,7 +210,7 @@ Partial Class FRM_Billing
         Me.Label6.BackColor = System.Drawing.Color.Transparent
         Me.Label6.Font = New System.Drawing.Font("Georgia", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Label6.Location = New System.Drawing.Point(66, 136)
+        Me.Label6.Location = New System.Drawing.Point(66, 106)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(53, 18)
         Me.Label6.TabIndex = 220
@@ -298,7 +298,7 @@ Partial Class FRM_Billing
         Me.Label13.BackColor = System.Drawing.Color.Transparent
         Me.Label13.Font = New System.Drawing.Font("Georgia", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label13.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Label13.Location = New System.Drawing.Point(34, 106)
+        Me.Label13.Location = New System.Drawing.Point(34, 136)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(85, 18)
         Me.Label13.TabIndex = 114
