@@ -259,15 +259,15 @@ Public Class FRM_Billing
     End Sub
 
     ''' <summary>
-    ''' Sums the AMOUNT column (index 8) and stops at the first row whose amount is not above zero.
-    ''' A zero-amount item therefore ends the sum and later rows are not counted. The same sum seeds
+    ''' Sums the AMOUNT column (index 8) and stops at the new-row placeholder or the first row with
+    ''' no amount. A zero-amount item is counted and later rows are still summed. The same sum seeds
     ''' the final amount and tempfinalamt, the base later used by calculatefinalamt.
     ''' </summary>
     Private Sub calculatetotalamount()
         Try
             Dim totalamt As Decimal
             For Each rw As DataGridViewRow In DataGridView1.Rows
-                If rw.Cells(8).Value > 0 Then
+                If Not rw.IsNewRow AndAlso rw.Cells(8).Value IsNot Nothing Then
                     totalamt += Decimal.Parse(rw.Cells(8).Value)
                 Else
                     Exit For
@@ -300,8 +300,8 @@ Public Class FRM_Billing
             DataGridView1.Columns(8).Name = "AMOUNT"
             DataGridView1.Columns(9).Name = "PRINT_TYPE_ID"
             DataGridView1.Columns(10).Name = "FLAG"
-            ' S.No is the row count before the add; DataGridView1_CellClick turns it back into a
-            ' row index by subtracting one.
+            ' S.No is the row count before the add; DataGridView1_CellClick takes the row index
+            ' from the selected row itself.
             Dim i As Integer = DataGridView1.Rows.Count
             Dim j As Integer = comboprinttype.SelectedValue.ToString()
             ' Column 9 carries the print type ID. TBL_BILL_DETAIL.PRINT_TYPE stores this ID, and
@@ -348,12 +348,12 @@ Public Class FRM_Billing
     End Sub
 
     ''' <summary>
-    ''' Entry point for saving. The advance and final amount must both parse before anything else
-    ''' runs; any exception ends the method with no message.
+    ''' Entry point for saving. A filled-in advance and the final amount must both parse before the
+    ''' other checks run; any exception ends the method with no message.
     ''' </summary>
     Private Sub btnsaveprint_Click(sender As Object, e As EventArgs) Handles btnsaveprint.Click
         Try
-            If Decimal.Parse(txtadvance.Text.Trim()) > Decimal.Parse(txtfinalamount.Text.Trim()) Then
+            If txtadvance.Text <> "" AndAlso Decimal.Parse(txtadvance.Text.Trim()) > Decimal.Parse(txtfinalamount.Text.Trim()) Then
                 MessageBox.Show("Amount Must Not Be Greater Than Total", "ERROR", MessageBoxButtons.OK)
                 Exit Sub
             ElseIf txtcustomername.Text = "" Then
@@ -382,8 +382,8 @@ Public Class FRM_Billing
                     Dim result As DialogResult = MessageBox.Show("Do You Want To Generate Bill", "Title", MessageBoxButtons.YesNo)
                     If result = Windows.Forms.DialogResult.Yes Then
                         ' Order matters: the report query below joins the rows these three inserts
-                        ' write on INVOICE_NO and ISVALID, so it must run after them. Each insert
-                        ' swallows its own errors, so the later steps still run if one fails.
+                        ' write on INVOICE_NO and ISVALID, so it must run after them. A failed
+                        ' header insert stops the save; the other inserts swallow their own errors.
                         InsertIntoBillHeader()
                         InsertIntoBillDetail()
                         insertinotpaydetail()
@@ -441,7 +441,8 @@ Public Class FRM_Billing
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show("Bill Not Saved", "ERROR", MessageBoxButtons.OK)
+            Throw
         End Try
     End Sub
 
@@ -706,6 +707,9 @@ Public Class FRM_Billing
     ''' </summary>
     Private Sub txttotalamount_TextChanged(sender As Object, e As EventArgs) Handles txttotalamount.TextChanged
         Try
+            CalculateCGST()
+            CalculateSGST()
+            CalculateIGST()
             Dim TVA As Decimal = Decimal.Parse(txtcgstpercent.Text.Trim()) + Decimal.Parse(txttotalamount.Text.Trim())
             txtvatnamount.Text = (TVA.ToString("0.00"))
             txtfinalamount.Text = (TVA.ToString("0.00"))
@@ -810,8 +814,8 @@ Public Class FRM_Billing
 
     Private Sub txtcustomername_SelectedIndexChanged(sender As Object, e As EventArgs) Handles txtcustomername.SelectedIndexChanged
         Try
-            If (txtcustomername.Text() = "") Or (CDbl(txtcustomername.SelectedValue.ToString()) = 0) Or (txtcustomername.Text() = "- ENTER NAME -") Or (txtcustomername.SelectedIndex = 0) Then
-                customerid = ""
+            If (txtcustomername.SelectedIndex = 0) OrElse (txtcustomername.Text() = "") OrElse (txtcustomername.Text() = "- ENTER NAME -") OrElse (CDbl(txtcustomername.SelectedValue.ToString()) = 0) Then
+                customerid = 0
             Else
                 ' customerid is the value the header and pay rows store. findgstno then loads the
                 ' GST number and the email used on save.
@@ -892,7 +896,7 @@ Public Class FRM_Billing
         Try
             If DataGridView1.Rows.Count > 0 Then
                 If DataGridView1.SelectedRows.Count > 0 Then
-                    rowindex = DataGridView1.SelectedRows(0).Cells("S.NO").Value - 1
+                    rowindex = DataGridView1.SelectedRows(0).Index
                     comboprinttype.SelectedValue() = DataGridView1.SelectedRows(0).Cells("S.NO").Value.ToString()
                     Dim c As String = DataGridView1.SelectedRows(0).Cells("PRINT_TYPE_ID").Value.ToString()
                     comboprinttype.SelectedValue() = DataGridView1.SelectedRows(0).Cells("PRINT_TYPE_ID").Value.ToString()
