@@ -66,11 +66,19 @@ Public Class FRM_PayBill1
     End Sub
     Sub FillPendingInvoice()
         Try
+            If ddlarchitectname.SelectedIndex = 0 Then
+                customerid = 0
+                DataGridView1.DataSource = Nothing
+                totalpending.Text = ""
+                totalpaid.Text = ""
+                txttotalpending.Text = "0.00"
+                Exit Sub
+            End If
             customerid = ddlarchitectname.SelectedValue.ToString
             ' This is the sum of FINAL_AMOUNT over every bill of the engineer, so it is the total
             ' billed.
             Dim ds As DataSet = con.fill("SELECT SUM(FINAL_AMOUNT) AS FINAL_AMOUNT  FROM TBL_BILL_HEADER WHERE ARCHITECT_ID=" & customerid)
-            totalpending.Text = ds.Tables(0).Rows(0).Item(0).ToString
+            totalpending.Text = If(IsDBNull(ds.Tables(0).Rows(0).Item(0)), "0", ds.Tables(0).Rows(0).Item(0).ToString)
 
 
             ' CalculatePendingAmount reads columns by position (0 = BILL_NO, 2 = DEBIT), so keep
@@ -93,6 +101,7 @@ Public Class FRM_PayBill1
 
             Dim total As Decimal
             Dim TotaPending As Decimal
+            InvoiceNo = 0
             ' Only positive DEBIT values count. InvoiceNo ends up as the BILL_NO of the last such
             ' row, and the next payment insert reuses it. Debits 500, 0 and 250 give total 750.00,
             ' with InvoiceNo taken from the third row.
@@ -173,7 +182,7 @@ Public Class FRM_PayBill1
                 MessageBox.Show("Please Select Consultant Enginer", "ERROR", MessageBoxButtons.OK)
                 Exit Sub
             End If
-            If txtPayAmount.Text = "" Then
+            If txtPayAmount.Text = "" Or txtPayAmount.Text = "0" Then
                 MessageBox.Show("Please Enter Amount To Pay", "ERROR", MessageBoxButtons.OK)
                 Exit Sub
             End If

@@ -118,4 +118,23 @@ Public Class PayBillTests
             End Using
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ConsultantPaymentIsNotPutOnTheLastConsultantsBillAndNeedsAnAmount()
+        FreshDatabase()
+        MakeBill(7, New Date(2026, 1, 5), 100, 10, 400, consultant:="Rao")
+        Dim con As New DBConectivity
+        con.executequery("INSERT INTO TBL_ARCHITECT_MASTER(ARCHITECT_ID,ARCHITECT_NAME,ARCHITECT_ADDRESS,ARCHITECT_CONTACT,ARCHITECT_EMAILID,ISVALID) VALUES (8,'Iyer','Road 8','557','i@example.org','Y')")
+        Using frm As New FRM_PayBill1
+            frm.Show()
+            Pick(frm.ddlarchitectname, 1)
+            Pick(frm.ddlarchitectname, 2)
+            Assert.Equal({"0", "0.00", "0"}, {frm.totalpending.Text, frm.totalpaid.Text, frm.txttotalpending.Text})
+            frm.txtPayAmount.Text = "100"
+            Assert.Equal({"Payment Recieved Successfully"}, Answering(Sub() Click(frm, "btnRecieveAmt")))
+            Assert.Equal({"0 100"}, Rows("SELECT BILL_NO,DEBIT FROM TBL_PAY_DETAIL WHERE ARCHITECT_ID=8").Select(Function(r) r("BILL_NO") & " " & r("DEBIT")))
+            Assert.Equal({"Please Enter Amount To Pay"}, Answering(Sub() Click(frm, "btnRecieveAmt")))
+            Assert.Single(Rows("SELECT PAY_ID FROM TBL_PAY_DETAIL WHERE ARCHITECT_ID=8"))
+        End Using
+    End Sub
 End Class
