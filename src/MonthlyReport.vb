@@ -23,7 +23,7 @@ Public Class MonthlyReport
         Try
             ' Opened on the first search and reused for later searches.
             If constr.State <> ConnectionState.Open Then constr.Open()
-            Dim rptDoc As New CrystalDecisions.CrystalReports.Engine.ReportDocument 'create report object'
+            Dim rptDoc As CrystalDecisions.CrystalReports.Engine.ReportDocument 'create report object'
             Dim ds As New DataSet                    'create dataset object'
 
             ' BETWEEN includes both dates; only year, month and day are passed, so the picker's
@@ -43,9 +43,14 @@ Public Class MonthlyReport
             rptDoc = New rptPendingAmount 'create object of crystal report
             rptDoc.SetDataSource(ds)   'set datasource for rptdoc object.
 
+            Dim oldDoc As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
             CrystalReportViewer1.ReportSource = rptDoc 'assign report to the viewer'
+            If oldDoc IsNot Nothing Then
+                oldDoc.Close()
+                oldDoc.Dispose()
+            End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -56,5 +61,15 @@ Public Class MonthlyReport
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    Private Sub MonthlyReport_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim doc As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        CrystalReportViewer1.ReportSource = Nothing
+        If doc IsNot Nothing Then
+            doc.Close()
+            doc.Dispose()
+        End If
+        constr.Dispose()
     End Sub
 End Class
