@@ -39,6 +39,8 @@ Public Class PayDetail
             ' open.
             constr.Close()
         Catch ex As Exception
+            constr.Close()
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
