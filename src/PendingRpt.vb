@@ -62,7 +62,7 @@ Public Class PendingRpt
             crd.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = crd
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -87,7 +87,12 @@ Public Class PendingRpt
             crd.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = crd
         Catch ex As Exception
-
+            CrystalReportViewer1.ReportSource = Nothing
+            MessageBox.Show(ex.Message)
         End Try
+    End Sub
+
+    Private Sub PendingRpt_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        constr.Dispose()
     End Sub
 End Class
