@@ -50,6 +50,7 @@ Public Class PrintTypeMaster
                 End If
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -93,6 +94,8 @@ Public Class PrintTypeMaster
                 End If
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End Try
 
             RefressData()
