@@ -39,7 +39,14 @@ Public Class ShopDetails
             txtemailid.Text = ds.Tables(0).Rows(0)("SHOP_EMAILID").ToString
             txtpassword.Text = ds.Tables(0).Rows(0)("SHOP_EMAILPASS").ToString
         Catch ex As Exception
-
+            txtshopname.Clear()
+            txtshopaddress.Clear()
+            txtcontactno1.Clear()
+            txtcontactno2.Clear()
+            txtgstno.Clear()
+            txtemailid.Clear()
+            txtpassword.Clear()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -58,7 +65,7 @@ Public Class ShopDetails
             MsgBox("Update Successfully", MsgBoxStyle.MsgBoxRight)
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -80,14 +87,15 @@ Public Class ShopDetails
                     Exit Sub
 
                 End If
-                Dim SMTP As New System.Net.Mail.SmtpClient()
-                Dim email As New System.Net.Mail.MailMessage()
+                Using SMTP As New System.Net.Mail.SmtpClient()
+                Dim email As System.Net.Mail.MailMessage
 
                 SMTP.Credentials = New System.Net.NetworkCredential(txtemailid.Text.ToString(), txtpassword.Text.ToString())
                 SMTP.Port = 587
                 SMTP.Host = "smtp.gmail.com"
                 SMTP.EnableSsl = True
                 email = New System.Net.Mail.MailMessage()
+                Using email
                 email.From = New System.Net.Mail.MailAddress(txtemailid.Text.ToString(), txtemailid.Text.ToString())
                 email.To.Add(txtemailid.Text.ToString())
 
@@ -95,11 +103,13 @@ Public Class ShopDetails
                 email.Body = "Shop Name :" & txtshopname.Text.ToString() & "Shop Adress :" & txtshopaddress.Text.ToString()
 
                 SMTP.Send(email)
+                End Using
+                End Using
                 MessageBox.Show("Configuration Successfully !!!! Login With Your Email To Test" + txtemailid.Text.ToString(), "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
 
             Catch ex As Exception
-                MessageBox.Show("Check Your Network Connection \n Check Email Id & Password", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("Check Your Network Connection " & vbCrLf & " Check Email Id & Password", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             End Try
 
