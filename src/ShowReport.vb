@@ -89,7 +89,7 @@ Public Class ShowReport
                 CrystalReportViewer1.Refresh()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
