@@ -172,6 +172,8 @@ Public Class UpdateBill
             MessageBox.Show("Record Insert Successfully", "Success", MessageBoxButtons.OK)
             RefressData()
         Catch ex As Exception
+            MessageBox.Show("Record Not Inserted", "ERROR", MessageBoxButtons.OK)
+            Throw
         End Try
     End Sub
     Private Sub maxdilldetailid()
@@ -404,6 +406,7 @@ Public Class UpdateBill
             calculatetotalamount()
             ClearHAll()
         Catch ex As Exception
+            MessageBox.Show("Record Not Updated", "ERROR", MessageBoxButtons.OK)
         End Try
 
     End Sub
@@ -546,6 +549,7 @@ Public Class UpdateBill
             txtvatnamount.Text = vatn.ToString("0.00")
             txtfinalamount.Text = vatn.ToString("0.00")
             tempfinalamt.Text = vatn.ToString("0.00")
+            calculatefinalamt()
         Catch ex As Exception
         End Try
     End Sub
