@@ -44,7 +44,7 @@ Public Class Vat
             ' Cleared only after save and reload succeed, so a failed save keeps the typed number.
             txtnewgstno.Clear()
         Catch ex As Exception
-
+            MessageBox.Show("The GST number could not be saved: " & ex.Message, "GST", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class
