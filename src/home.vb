@@ -344,6 +344,7 @@ Public Class home
             Dim ds1 As DataSet = con.fill("SELECT MM.MENU_VALUE,MC.LEVEL_ID,MC.MENU_ID FROM TBL_MENU_CONTROL MC,TBL_MENU_MASTER MM WHERE MC.MENU_ID=MM.MENU_ID AND MC.LEVEL_ID=" & dat & "")
             fillmenu(ds1)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
