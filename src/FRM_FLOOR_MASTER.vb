@@ -39,6 +39,7 @@ Public Class FRM_FLOOR_MASTER
                 Next
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -82,6 +83,9 @@ Public Class FRM_FLOOR_MASTER
                     MsgBox("Update Successfully", MsgBoxStyle.MsgBoxRight)
                 End If
             Catch ex As Exception
+                constr.Close()
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End Try
             constr.Close()
 

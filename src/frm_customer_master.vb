@@ -54,6 +54,7 @@ Public Class frm_customer_master
                 Next
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -112,6 +113,9 @@ Public Class frm_customer_master
                     MsgBox("Update Successfully", MsgBoxStyle.MsgBoxRight)
                 End If
             Catch ex As Exception
+                constr.Close()
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End Try
             constr.Close()
 
