@@ -22,7 +22,7 @@ Public Class DailyReport
     Private Sub fillreport()
         Try
             If Not constr.State = ConnectionState.Open Then constr.Open()
-            Dim rpt As ReportDocument = New ReportDocument
+            Dim rpt As ReportDocument
             ' Only the year, month and day of the picker are passed, so its time of day never
             ' affects the match. Date_Pass_ToDB gives the text that cdate turns into the date
             ' compared with BILL_DATE.
@@ -39,7 +39,12 @@ Public Class DailyReport
             rpt = New rptPendingAmount
             rpt.SetDataSource(ds)
             ' This line puts the filled report into the viewer, which fills the whole form.
+            Dim old As ReportDocument = TryCast(CrystalReportViewer1.ReportSource, ReportDocument)
             CrystalReportViewer1.ReportSource = rpt
+            If old IsNot Nothing Then
+                old.Close()
+                old.Dispose()
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

@@ -45,7 +45,7 @@ Public Class PendingRpt
             If constr.State <> ConnectionState.Open Then constr.Open()
 
 
-            Dim crd As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+            Dim crd As CrystalDecisions.CrystalReports.Engine.ReportDocument
             ' Only bills with a pending amount above zero are reported.
             Dim dscmd As New OleDbDataAdapter("select * from TBL_BILL_HEADER where PENDING_AMOUNT >0.00", constr)
 
@@ -60,7 +60,12 @@ Public Class PendingRpt
             da2.Fill(ds, "SHOP_DETAILS")
             crd = New rptPendingAmount
             crd.SetDataSource(ds)
+            Dim old As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
             CrystalReportViewer1.ReportSource = crd
+            If old IsNot Nothing Then
+                old.Close()
+                old.Dispose()
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -70,7 +75,7 @@ Public Class PendingRpt
     Private Sub btnfindbill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfindbill.Click
         Try
             If constr.State <> ConnectionState.Open Then constr.Open()
-            Dim crd As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+            Dim crd As CrystalDecisions.CrystalReports.Engine.ReportDocument
             ' OLE DB binds ? placeholders by position, so the parameter name is ignored and the
             ' order of added parameters must match.
             Dim dscmd As New OleDbDataAdapter("select * from TBL_BILL_HEADER where PENDING_AMOUNT >0.00 and CUSTOMER_NAME=?", constr)
@@ -85,7 +90,12 @@ Public Class PendingRpt
             da2.Fill(ds, "SHOP_DETAILS")
             crd = New rptPendingAmount
             crd.SetDataSource(ds)
+            Dim old As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
             CrystalReportViewer1.ReportSource = crd
+            If old IsNot Nothing Then
+                old.Close()
+                old.Dispose()
+            End If
         Catch ex As Exception
             CrystalReportViewer1.ReportSource = Nothing
             MessageBox.Show(ex.Message)
