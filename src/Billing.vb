@@ -5,7 +5,7 @@ Public Class Billing
 
 
     Dim rs As New ResizeControl
-    Dim rs1 As New Class2
+    Dim rs1 As New ShapedForm
 
     Dim commac As String
     Private Sub Billing_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -73,10 +73,10 @@ Partial Public Class Class1
     Private Sub InitializeComponent()
         Me.SuspendLayout()
         '
-        'Class2
+        'ShapedForm
         '
         Me.ClientSize = New System.Drawing.Size(284, 262)
-        Me.Name = "Class2"
+        Me.Name = "ShapedForm"
         Me.ResumeLayout(False)
 
     End Sub

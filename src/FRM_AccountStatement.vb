@@ -10,7 +10,7 @@ Public Class FRM_AccountStatement
 
     Dim rs As New ResizeControl
 
-    Dim rs1 As New Class2
+    Dim rs1 As New ShapedForm
 
     Dim commac As String
 

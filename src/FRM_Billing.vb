@@ -21,7 +21,7 @@ Imports System.Net.Mail
 Public Class FRM_Billing
 
     Dim rs As New ResizeControl()
-    Dim rs1 As New Class2()
+    Dim rs1 As New ShapedForm()
     Dim commac As String
     Dim constr As New OleDbConnection
     Dim cmd As New OleDbCommand

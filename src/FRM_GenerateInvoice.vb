@@ -1,6 +1,6 @@
 Public Class FRM_GenerateInvoice
     Dim rs As New ResizeControl()
-    Dim rs1 As New Class2()
+    Dim rs1 As New ShapedForm()
     Dim commac As String
     Dim constr As New OleDb.OleDbConnection
     Dim cmd As New OleDb.OleDbCommand

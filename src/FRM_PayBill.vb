@@ -8,7 +8,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 ''' </summary>
 Public Class FRM_PayBill
     Dim rs As New ResizeControl
-    Dim rs1 As New Class2
+    Dim rs1 As New ShapedForm
     Dim commac As String
     Dim constr As New OleDb.OleDbConnection
     Dim cmd As New OleDb.OleDbCommand

@@ -5,7 +5,7 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class FRM_PayBill1
     Dim rs As New ResizeControl
-    Dim rs1 As New Class2
+    Dim rs1 As New ShapedForm
     Dim commac As String
 
 

@@ -3,7 +3,7 @@ Public Class FRM_PayBillDetails
     Dim updateid As Integer
     Dim RowIndex As Integer
     Dim rs As ResizeControl = New ResizeControl
-    Dim rs1 As Class2 = New Class2
+    Dim rs1 As ShapedForm = New ShapedForm
     Dim commac As String
     Dim constr As New OleDbConnection
 

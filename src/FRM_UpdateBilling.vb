@@ -9,7 +9,7 @@ Imports CrystalDecisions.Shared
 
 Public Class FRM_UpdateBilling
     Dim rs As New ResizeControl  ' ADD Form resize control
-    Dim rs1 As New Class2  ' ADD Form resize control
+    Dim rs1 As New ShapedForm  ' ADD Form resize control
     Dim commac As String  ' STORE USER SELECT RESIZE OR NOT
     Dim constr As New OleDbConnection
     Dim cmd As New OleDbCommand

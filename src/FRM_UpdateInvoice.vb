@@ -5,7 +5,7 @@ Imports System.Net.Mail
 Imports System.Globalization
 Public Class FRM_UpdateInvoice
     Dim rs As New ResizeControl
-    Dim rs1 As New Class2
+    Dim rs1 As New ShapedForm
     Dim commac As String
 
     Private Sub Billing_Load(sender As Object, e As EventArgs) Handles MyBase.Load

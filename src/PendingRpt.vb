@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Public Class PendingRpt
     Dim rs As New ResizeControl
-    Dim rs1 As New Class2
+    Dim rs1 As New ShapedForm
     Dim constr As New OleDbConnection()
     Dim cmd As New OleDbCommand()
     Dim da As New OleDbDataAdapter()

@@ -1,5 +1,5 @@
 Public Class PrintTypeMaster
-    Dim rs As New ResizeControl, rs1 As New Class2, commac As String
+    Dim rs As New ResizeControl, rs1 As New ShapedForm, commac As String
     Dim constr As New OleDb.OleDbConnection
     Dim cmd As New OleDb.OleDbCommand
     Dim da As New OleDb.OleDbDataAdapter

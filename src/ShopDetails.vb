@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Public Class ShopDetails
 
     Dim rs As New ResizeControl
-    Dim rs1 As New Class2
+    Dim rs1 As New ShapedForm
     Dim commac As String
     Dim constr As New OleDbConnection
     Dim cmd As New OleDbCommand

@@ -5,7 +5,7 @@ Imports Microsoft.Win32
 Public Class home
     'This Shop is used for calling Resize Project
     Private rs As New ResizeControl
-    Private rs1 As New Class2
+    Private rs1 As New ShapedForm
     Private commac As String
     Dim constr As New OleDbConnection
     Dim cmd As New OleDbCommand

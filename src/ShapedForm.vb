@@ -1,6 +1,6 @@
 Imports System.Drawing.Drawing2D
 
-Partial Public Class Class2
+Partial Public Class ShapedForm
     Inherits Form
     Public oFormPath As GraphicsPath
     Private oOriginalRegion As Region = Nothing
@@ -72,10 +72,10 @@ Partial Public Class Class2
     Private Sub InitializeComponent()
         Me.SuspendLayout()
         '
-        'Class2
+        'ShapedForm
         '
         Me.ClientSize = New System.Drawing.Size(284, 262)
-        Me.Name = "Class2"
+        Me.Name = "ShapedForm"
         Me.ResumeLayout(False)
 
     End Sub
