@@ -222,7 +222,7 @@ Public Class FRM_PayBillDetails
                         Dim strAmountInWord As String
                         ' The amount in words is worked out here and added to the report query as
                         ' a literal column.
-                        strAmountInWord = Module2.AmountInWord(CDec(DataGridView1.SelectedRows(0).Cells("DEBIT").Value)).ToString()
+                        strAmountInWord = AmountInWords.AmountInWord(CDec(DataGridView1.SelectedRows(0).Cells("DEBIT").Value)).ToString()
 
                         Dim ds As DataSet
                         ds = con.fill("SELECT CM.NAME_OF_PROJECT,CM.SUBJECT,AM.ARCHITECT_NAME,AM.ARCHITECT_ADDRESS, PD.BILL_NO , PD.PAY_ID, PD.DEBIT,PD.CREDIT,PD.PAY_DATE,'" & strAmountInWord & "' AS AMTINWORD FROM TBL_PAY_DETAIL PD,TBL_ARCHITECT_MASTER AM  , TBL_CLIENT_MASTER CM WHERE AM.ARCHITECT_ID = PD.ARCHITECT_ID AND CM.CLIENT_ID = PD.CLIENT_ID AND  PAY_ID =" & updateid & "")

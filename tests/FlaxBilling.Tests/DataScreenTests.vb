@@ -1,6 +1,6 @@
 ''' <summary>
-''' The detail screens and the bill screens of issue 3, driven through their forms on a fresh
-''' database.
+''' Consultant, Office and GST details, Update Bill and the Bill Payment Statement, driven through
+''' their forms on a fresh database.
 ''' </summary>
 Public Class DataScreenTests
     Private ReadOnly con As New DBConectivity

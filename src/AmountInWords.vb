@@ -1,4 +1,4 @@
-Module Module2
+Module AmountInWords
     ''' <summary>
     ''' Repeats str intD times; zero or a negative count gives an empty string.
     ''' </summary>
