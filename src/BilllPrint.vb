@@ -20,16 +20,8 @@ Public Class BilllPrint
         End Try
     End Sub
     Private Sub BilllPrint_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
-        ShowReport(Nothing)
+        ReplaceReport(Me.CrystalReportViewer1, Nothing)
         constr.Dispose()
-    End Sub
-    Private Sub ShowReport(ByVal rptdoc As ReportDocument)
-        Dim old As ReportDocument = TryCast(Me.CrystalReportViewer1.ReportSource, ReportDocument)
-        Me.CrystalReportViewer1.ReportSource = rptdoc
-        If old IsNot Nothing Then
-            old.Close()
-            old.Dispose()
-        End If
     End Sub
     Private Sub btnfindbill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfindbill.Click
         Try
@@ -70,11 +62,11 @@ Public Class BilllPrint
             If VatDet = "-" Then
                 rptdoc = New small
                 rptdoc.SetDataSource(ds)
-                ShowReport(rptdoc)
+                ReplaceReport(Me.CrystalReportViewer1, rptdoc)
             Else
                 rptdoc = New VATsmall
                 rptdoc.SetDataSource(ds)
-                ShowReport(rptdoc)
+                ReplaceReport(Me.CrystalReportViewer1, rptdoc)
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)

@@ -74,12 +74,7 @@ Public Class Billwithvat
             ' Always the VAT layout; the header's Vat value is not checked here.
             rptdoc = New VATsmall
             rptdoc.SetDataSource(ds)
-            Dim oldrpt As ReportDocument = TryCast(Me.CrystalReportViewer1.ReportSource, ReportDocument)
-            Me.CrystalReportViewer1.ReportSource = rptdoc
-            If oldrpt IsNot Nothing Then
-                oldrpt.Close()
-                oldrpt.Dispose()
-            End If
+            ReplaceReport(Me.CrystalReportViewer1, rptdoc)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -94,12 +89,7 @@ Public Class Billwithvat
     End Sub
 
     Private Sub Billwithvat_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        Dim oldrpt As ReportDocument = TryCast(Me.CrystalReportViewer1.ReportSource, ReportDocument)
-        Me.CrystalReportViewer1.ReportSource = Nothing
-        If oldrpt IsNot Nothing Then
-            oldrpt.Close()
-            oldrpt.Dispose()
-        End If
+        ReplaceReport(Me.CrystalReportViewer1, Nothing)
         constr.Dispose()
     End Sub
 End Class

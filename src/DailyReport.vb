@@ -39,12 +39,7 @@ Public Class DailyReport
             rpt = New rptPendingAmount
             rpt.SetDataSource(ds)
             ' This line puts the filled report into the viewer, which fills the whole form.
-            Dim old As ReportDocument = TryCast(CrystalReportViewer1.ReportSource, ReportDocument)
-            CrystalReportViewer1.ReportSource = rpt
-            If old IsNot Nothing Then
-                old.Close()
-                old.Dispose()
-            End If
+            ReplaceReport(CrystalReportViewer1, rpt)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

@@ -61,12 +61,7 @@ Public Class FRM_PendingReport
             da2.Fill(ds, "SHOP_DETAILS")
             Dim crd As New rptPendingAmount
             crd.SetDataSource(ds)
-            Dim old As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-            CrystalReportViewer1.ReportSource = crd
-            If old IsNot Nothing Then
-                old.Close()
-                old.Dispose()
-            End If
+            ReplaceReport(CrystalReportViewer1, crd)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -43,12 +43,7 @@ Public Class MonthlyReport
             rptDoc = New rptPendingAmount 'create object of crystal report
             rptDoc.SetDataSource(ds)   'set datasource for rptdoc object.
 
-            Dim oldDoc As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-            CrystalReportViewer1.ReportSource = rptDoc 'assign report to the viewer'
-            If oldDoc IsNot Nothing Then
-                oldDoc.Close()
-                oldDoc.Dispose()
-            End If
+            ReplaceReport(CrystalReportViewer1, rptDoc) 'assign report to the viewer'
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -64,12 +59,7 @@ Public Class MonthlyReport
     End Sub
 
     Private Sub MonthlyReport_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        Dim doc As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-        CrystalReportViewer1.ReportSource = Nothing
-        If doc IsNot Nothing Then
-            doc.Close()
-            doc.Dispose()
-        End If
+        ReplaceReport(CrystalReportViewer1, Nothing)
         constr.Dispose()
     End Sub
 End Class

@@ -60,12 +60,7 @@ Public Class PendingRpt
             da2.Fill(ds, "SHOP_DETAILS")
             crd = New rptPendingAmount
             crd.SetDataSource(ds)
-            Dim old As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-            CrystalReportViewer1.ReportSource = crd
-            If old IsNot Nothing Then
-                old.Close()
-                old.Dispose()
-            End If
+            ReplaceReport(CrystalReportViewer1, crd)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -90,12 +85,7 @@ Public Class PendingRpt
             da2.Fill(ds, "SHOP_DETAILS")
             crd = New rptPendingAmount
             crd.SetDataSource(ds)
-            Dim old As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-            CrystalReportViewer1.ReportSource = crd
-            If old IsNot Nothing Then
-                old.Close()
-                old.Dispose()
-            End If
+            ReplaceReport(CrystalReportViewer1, crd)
         Catch ex As Exception
             CrystalReportViewer1.ReportSource = Nothing
             MessageBox.Show(ex.Message)
