@@ -185,14 +185,17 @@ Public Class FRM_PayBill
             End If
             Dim architectid As Integer = ddlarchitectname.SelectedValue.ToString
             Dim clientid As Integer = ddlclientname.SelectedValue.ToString
-            Dim advanceValue As String = CDec(txtAdvance.Text.Trim).ToString()
-            Dim creditValue As String = CDec(txtCreditAmount.Text.Trim).ToString()
+            ' The amounts are written with invariant culture, so the SQL literals always use '.'
+            ' as the decimal separator. All three are read before anything is written.
+            Dim advanceValue As String = CDec(txtAdvance.Text.Trim).ToString(System.Globalization.CultureInfo.InvariantCulture)
+            Dim creditValue As String = CDec(txtCreditAmount.Text.Trim).ToString(System.Globalization.CultureInfo.InvariantCulture)
+            Dim payValue As String = CDec(txtPayAmount.Text.Trim).ToString(System.Globalization.CultureInfo.InvariantCulture)
             ' The bill's received amount is written first, then the log row. In the log, DEBIT is
             ' this payment and CREDIT is the balance left after it.
             con.executequery("UPDATE TBL_BILL_HEADER SET [ADVANCE]=" & advanceValue & " WHERE BILL_NO=" & InvoiceNo)
             ' Doubling single quotes keeps the description inside its SQL string literal. Both
             ' dates are stored as dd-MM-yyyy text.
-            con.executequery("INSERT INTO TBL_PAY_DETAIL (BILL_NO,ARCHITECT_ID,CLIENT_ID,PAY_DATE,DEBIT,CREDIT,TRANS_DATE,PAY_DESC,ISVALID) VALUES(" & InvoiceNo & "," & architectid & "," & clientid & ",'" & DateTimePicker1.Value.ToString("dd-MM-yyyy") & "'," & CDec(txtPayAmount.Text.Trim).ToString() & "," & creditValue & ",'" & DateTime.Now.ToString("dd-MM-yyyy") & "','" & txtpaydesc.Text.ToString().Replace("'", "''") & "','Y')")
+            con.executequery("INSERT INTO TBL_PAY_DETAIL (BILL_NO,ARCHITECT_ID,CLIENT_ID,PAY_DATE,DEBIT,CREDIT,TRANS_DATE,PAY_DESC,ISVALID) VALUES(" & InvoiceNo & "," & architectid & "," & clientid & ",'" & DateTimePicker1.Value.ToString("dd-MM-yyyy") & "'," & payValue & "," & creditValue & ",'" & DateTime.Now.ToString("dd-MM-yyyy") & "','" & txtpaydesc.Text.ToString().Replace("'", "''") & "','Y')")
             MessageBox.Show("Payment Recieved Successfully", "OK", MessageBoxButtons.OK)
             ' The grid is reloaded so a bill that is now fully paid drops out. The boxes are
             ' cleared afterwards.

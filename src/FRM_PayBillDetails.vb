@@ -195,7 +195,7 @@ Public Class FRM_PayBillDetails
                     ' payment is marked invalid before the header is rewritten.
                     BackAmount = AdvanceAmount - PayAmount
 
-                    con.executequery("UPDATE TBL_BILL_HEADER SET [ADVANCE]=" & BackAmount & " WHERE BILL_NO=" & InvoiceNo)
+                    con.executequery("UPDATE TBL_BILL_HEADER SET [ADVANCE]=" & BackAmount.ToString(System.Globalization.CultureInfo.InvariantCulture) & " WHERE BILL_NO=" & InvoiceNo)
                     MessageBox.Show("Record Delete Succesfully", "OK", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     ' The row is taken out of the grid directly, without loading the payments
                     ' again.

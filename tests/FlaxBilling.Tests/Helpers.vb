@@ -58,6 +58,17 @@ Public Module Helpers
         Raise(grid, "OnCellMouseUp", New DataGridViewCellMouseEventArgs(1, index, 5, 5, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)))
     End Sub
 
+    ''' <summary>Runs action with the thread's culture set to name, as on a machine set to it.</summary>
+    Public Sub InCulture(ByVal name As String, ByVal action As Action)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     ''' <summary>The rows that sql reads from the database.</summary>
     Public Function Rows(ByVal sql As String) As List(Of DataRow)
         Return CType(New DBConectivity().fill(sql), DataSet).Tables(0).Rows.Cast(Of DataRow).ToList()

@@ -76,6 +76,33 @@ Public Class PayBillTests
     End Sub
 
     <Fact>
+    Public Sub ClientPaymentAndItsDeletionKeepTheCentsUnderACommaDecimalCulture()
+        FreshDatabase()
+        MakeBill(7, New Date(2026, 1, 5), 100, 10, 400)
+        InCulture("de-DE",
+            Sub()
+                Using frm As New FRM_PayBill
+                    frm.Show()
+                    Pick(frm.ddlarchitectname, 1)
+                    Pick(frm.ddlclientname, 1)
+                    ClickRow(frm.DataGridView1, 0)
+                    frm.txtPayAmount.Text = "250,5"
+                    Assert.Equal({"Payment Recieved Successfully"}, Answering(Sub() Click(frm, "btnRecieveAmt")))
+                    Assert.Equal(650.5D, CDec(Scalar("SELECT ADVANCE FROM TBL_BILL_HEADER WHERE BILL_NO=7")))
+                End Using
+                Using details As New FRM_PayBillDetails
+                    details.Show()
+                    Pick(details.ddlarchitectname, 1)
+                    Pick(details.ddlclientname, 1)
+                    Pick(details.ddlbillno, 1)
+                    RightClickRow(details.DataGridView1, 1)
+                    Answering(Sub() details.DeleteRowToolStripMenuItem.PerformClick())
+                End Using
+            End Sub)
+        Assert.Equal(400D, CDec(Scalar("SELECT ADVANCE FROM TBL_BILL_HEADER WHERE BILL_NO=7")))
+    End Sub
+
+    <Fact>
     Public Sub DeletingTwoPaymentsInARowTakesOutEachRowOnce()
         FreshDatabase()
         MakeBill(7, New Date(2026, 1, 5), 2000, 10, 5000)
