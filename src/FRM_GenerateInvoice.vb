@@ -295,12 +295,15 @@ Public Class FRM_GenerateInvoice
             ElseIf ddlclientname.Text = "" Then
                 MessageBox.Show("Please Enter Client Name", "ERROR", MessageBoxButtons.OK)
                 Exit Sub
-            ElseIf ddlclientname.SelectedIndex = 0 Or ddlarchitectname.SelectedIndex = -1 Then
+            ElseIf ddlclientname.SelectedIndex = 0 Or ddlclientname.SelectedIndex = -1 Then
                 MessageBox.Show("Please Enter Client Name", "ERROR", MessageBoxButtons.OK)
                 Exit Sub
             ElseIf txtrate.Text = "" Or txtrate.Text = 0 Then
                 txtrate.BackColor = Color.Red
                 MessageBox.Show("Please Enter Rate Amount", "ERROR", MessageBoxButtons.OK)
+                Exit Sub
+            ElseIf Not IsNumeric(txtcgstnum.Text) Or Not IsNumeric(txtsgstnum.Text) Then
+                MessageBox.Show("Please Enter CGST And SGST", "ERROR", MessageBoxButtons.OK)
                 Exit Sub
             End If
 

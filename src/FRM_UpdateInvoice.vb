@@ -38,12 +38,13 @@ Public Class FRM_UpdateInvoice
     Dim ShopPassword As String
 
     ''' <summary>
-    ''' Parses with the invariant culture and writes back with a "." separator, so the SQL text does
-    ''' not depend on the machine's locale. For example "1,250.50" becomes "1250.50". Empty or
-    ''' non-numeric input throws, and the caller's Catch then skips that whole statement.
+    ''' Parses with the current culture, in which the boxes show their amounts, and writes back with
+    ''' a "." separator, so the SQL text does not depend on the machine's locale. For example
+    ''' "1250,50" under a comma-decimal locale becomes "1250.50". Empty or non-numeric input throws,
+    ''' and the caller's Catch then skips that whole statement.
     ''' </summary>
     Private Function SqlNumber(ByVal value As Object) As String
-        Return Decimal.Parse(value.ToString.Trim, NumberStyles.Number, CultureInfo.InvariantCulture).ToString(CultureInfo.InvariantCulture)
+        Return Decimal.Parse(value.ToString.Trim, NumberStyles.Number, CultureInfo.CurrentCulture).ToString(CultureInfo.InvariantCulture)
     End Function
 
     ''' <summary>
@@ -340,12 +341,14 @@ Public Class FRM_UpdateInvoice
                 MessageBox.Show("Please Enter Architect Name", "ERROR", MessageBoxButtons.OK)
             ElseIf ddlclientname.Text = "" Then
                 MessageBox.Show("Please Enter Client Name", "ERROR", MessageBoxButtons.OK)
-            ElseIf ddlclientname.SelectedIndex = 0 Or ddlarchitectname.SelectedIndex = -1 Then
+            ElseIf ddlclientname.SelectedIndex = 0 Or ddlclientname.SelectedIndex = -1 Then
                 MessageBox.Show("Please Enter Client Name", "ERROR", MessageBoxButtons.OK)
             ElseIf txtrate.Text = "" Or txtrate.Text = 0 Then
                 txtrate.BackColor = Color.Red
                 MessageBox.Show("Please Enter Rate Amount", "ERROR", MessageBoxButtons.OK)
                 Exit Sub
+            ElseIf Not IsNumeric(txtcgstnum.Text) Or Not IsNumeric(txtsgstnum.Text) Then
+                MessageBox.Show("Please Enter CGST And SGST", "ERROR", MessageBoxButtons.OK)
             Else
                 Try
                     Dim result As DialogResult = MessageBox.Show("Do You Want To Update Bill", "Title", MessageBoxButtons.YesNo)
@@ -402,8 +405,8 @@ Public Class FRM_UpdateInvoice
             Else
                 OfficeId = 2
             End If
-            ' BILL_DATE is stored as dd-MM-yyyy text. Any empty amount field makes SqlNumber
-            ' throw, and the header is then left unchanged while the other save steps still run.
+            ' BILL_DATE is stored as dd-MM-yyyy text. The click has already stopped on an empty
+            ' rate, advance, final amount or tax percentage, so SqlNumber gets numbers here.
             con.executequery("UPDATE TBL_BILL_HEADER SET " +
                          "[ARCHITECT_ID]=" + architectid.ToString + "," +
                          "[CLIENT_ID]=" + clientid.ToString + "," +

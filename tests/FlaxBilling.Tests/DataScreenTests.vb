@@ -101,6 +101,11 @@ Public Class DataScreenTests
             Assert.Equal({"Record Update Successfully"}, Answering(Sub() Find(Of Button)(frm, "btnadd").PerformClick()))
             Assert.Equal({"1500.00", "15000.00", "12000.00"}, {frm.txttotalsqft.Text, frm.txtfinalamount.Text, frm.txtpendingamount.Text})
 
+            ' An empty tax box is refused before the payment row is logged.
+            frm.txtsgstnum.Text = ""
+            Assert.Equal({"Please Enter CGST And SGST"}, Answering(Sub() frm.btnsaveprint.PerformClick()))
+            Assert.Single(Rows("SELECT * FROM TBL_PAY_DETAIL WHERE BILL_NO=1"))
+            frm.txtsgstnum.Text = "0"
             Assert.Equal({"Do You Want To Update Bill"}, Answering(Sub() frm.btnsaveprint.PerformClick()))
         End Using
         Application.OpenForms.OfType(Of ShowReport)().Single().Close()
@@ -109,6 +114,22 @@ Public Class DataScreenTests
         ' Each save logs the advance standing and the balance left, as the create screen does.
         Dim pay = Rows("SELECT DEBIT,CREDIT,PAY_DESC FROM TBL_PAY_DETAIL WHERE BILL_NO=1 ORDER BY PAY_ID DESC")(0)
         Assert.Equal({"3000", "12000", "Advance Deposit"}, {CStr(pay(0)), CStr(pay(1)), pay(2)})
+    End Sub
+
+    <Fact>
+    Public Sub UpdateBillKeepsTheAmountsUnderACommaDecimalCulture()
+        MakeBill(1, New Date(2026, 1, 5), 1000, 10.5D, 3000)
+        InCulture("de-DE",
+            Sub()
+                Using frm As New FRM_UpdateInvoice("NEW", 0)
+                    frm.Show()
+                    frm.txtbillno.Text = "1"
+                    Find(Of Button)(frm, "btnsearch").PerformClick()
+                    Answering(Sub() frm.btnsaveprint.PerformClick())
+                End Using
+            End Sub)
+        Application.OpenForms.OfType(Of ShowReport)().Single().Close()
+        Assert.Equal({1000D, 10.5D, 10500D}, Rows("SELECT TOTAL_SQFT,RATE,FINAL_AMOUNT FROM TBL_BILL_HEADER WHERE BILL_NO=1")(0).ItemArray.Select(Function(v) CDec(v)))
     End Sub
 
     <Fact>

@@ -129,6 +129,11 @@ Public Class MasterAndCreateBillTests
             Assert.Empty(Rows("SELECT * FROM TBL_BILL_HEADER"))
 
             bill.txtadvance.Text = "5000"
+            ' An empty tax box is refused before any row is written.
+            bill.txtcgstnum.Text = ""
+            Assert.Equal({"Please Enter CGST And SGST"}, Answering(Sub() bill.btnsaveprint.PerformClick()))
+            Assert.Empty(Rows("SELECT * FROM TBL_BILL_DETAIL"))
+            bill.txtcgstnum.Text = "9"
             Answering(Sub() bill.btnsaveprint.PerformClick())
         End Using
         Dim h = Rows("SELECT * FROM TBL_BILL_HEADER").Single()
