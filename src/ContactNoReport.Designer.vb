@@ -26,6 +26,7 @@ Partial Class ContactNoReport
         Me.Label2 = New System.Windows.Forms.Label
         Me.txtname = New System.Windows.Forms.TextBox
         Me.btnfindbill = New System.Windows.Forms.Button
+        Me.CrystalReportViewer1 = New CrystalDecisions.Windows.Forms.CrystalReportViewer
         Me.SuspendLayout()
         '
         'Label2
@@ -62,6 +63,18 @@ Partial Class ContactNoReport
         Me.btnfindbill.Text = "Search Bill"
         Me.btnfindbill.UseVisualStyleBackColor = False
         '
+        'CrystalReportViewer1
+        '
+        Me.CrystalReportViewer1.ActiveViewIndex = -1
+        Me.CrystalReportViewer1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CrystalReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CrystalReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.CrystalReportViewer1.Name = "CrystalReportViewer1"
+        Me.CrystalReportViewer1.SelectionFormula = ""
+        Me.CrystalReportViewer1.Size = New System.Drawing.Size(284, 262)
+        Me.CrystalReportViewer1.TabIndex = 0
+        Me.CrystalReportViewer1.ViewTimeSelectionFormula = ""
+        '
         'ContactNoReport
         '
         Me.AcceptButton = Me.btnfindbill
@@ -71,6 +84,7 @@ Partial Class ContactNoReport
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.txtname)
         Me.Controls.Add(Me.btnfindbill)
+        Me.Controls.Add(Me.CrystalReportViewer1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "ContactNoReport"
         Me.Text = "ContactNoReport"
@@ -82,4 +96,5 @@ Partial Class ContactNoReport
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents txtname As System.Windows.Forms.TextBox
     Private WithEvents btnfindbill As System.Windows.Forms.Button
+    Friend WithEvents CrystalReportViewer1 As CrystalDecisions.Windows.Forms.CrystalReportViewer
 End Class

@@ -50,6 +50,7 @@ Public Class ContactNoReport
             da1.Fill(ds, "SHOP_DETAILS")
             rpt = New rptPendingAmount
             rpt.SetDataSource(ds)
+            ReplaceReport(CrystalReportViewer1, rpt)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
